@@ -1,0 +1,67 @@
+Partial Class AlteracaoProdutos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckCodSitTrib As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckIVA As System.Windows.Forms.CheckBox
+    Friend WithEvents txtIVA As System.Windows.Forms.TextBox
+    Friend WithEvents txtCodSitTrib As System.Windows.Forms.TextBox
+    Friend WithEvents txtClassFiscal As System.Windows.Forms.ComboBox
+    Friend WithEvents txtMoeda As System.Windows.Forms.ComboBox
+    Friend WithEvents ProdutoInativo As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtPacote As System.Windows.Forms.TextBox
+    Friend WithEvents ChkPacote As System.Windows.Forms.CheckBox
+    Friend WithEvents chkInativo As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtEcfAliquota As System.Windows.Forms.TextBox
+    Friend WithEvents ChkEcfAliquota As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TxtFiltroDescrição As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCampo As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ComboCampos As System.Windows.Forms.ComboBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents ComboSetor As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckLinha As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckMarca As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckSetor As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboLinha As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboMarca As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckLocal As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboLocal As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckAtualizarCest As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCSTIPI As System.Windows.Forms.TextBox
+    Friend WithEvents CheckCSTIPI As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCSTCOFINS As System.Windows.Forms.TextBox
+    Friend WithEvents CheckCSTCOFINS As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCSTPIS As System.Windows.Forms.TextBox
+    Friend WithEvents CheckCSTPIS As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCest As System.Windows.Forms.TextBox
+    Friend WithEvents txtPeso As System.Windows.Forms.TextBox
+    Friend WithEvents CheckPeso As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckGerarCodBarras As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckZerarEstoque As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckVerificarCodBarras As System.Windows.Forms.CheckBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TxtFiltroNãoDescrição As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecoSite As System.Windows.Forms.TextBox
+    Friend WithEvents CheckPrecoSite As System.Windows.Forms.CheckBox
+    Friend WithEvents txtMargemPromoção As System.Windows.Forms.TextBox
+    Friend WithEvents txtMargemTabela As System.Windows.Forms.TextBox
+    Friend WithEvents txtMargemAvista As System.Windows.Forms.TextBox
+    Friend WithEvents CheckMargemPromoção As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckMargemTabela As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckMargemAvista As System.Windows.Forms.CheckBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ComboSinal As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckNaoCompram As System.Windows.Forms.CheckBox
+    Friend WithEvents DataUltimaVenda As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CheckExcluirProdutos As System.Windows.Forms.CheckBox
+    Friend WithEvents txtIBSCBS_CST As System.Windows.Forms.TextBox
+    Friend WithEvents txtIBSCBS_cClassTrib As System.Windows.Forms.TextBox
+    Friend WithEvents chkIBSCBS_cClassTrib As System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class CatalogoProdutos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtNCM As System.Windows.Forms.TextBox
+    Friend WithEvents CheckNãoComissionar As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckAtivo As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPacote As System.Windows.Forms.TextBox
+    Friend WithEvents txtFigura As System.Windows.Forms.TextBox
+    Friend WithEvents txtObservacoes As System.Windows.Forms.TextBox
+    Friend WithEvents btAtualizacoes As System.Windows.Forms.Button
+    Friend WithEvents btGraficos As System.Windows.Forms.Button
+    Friend WithEvents LocalizarFigura As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMargemTabela As System.Windows.Forms.TextBox
+    Friend WithEvents txtMargemAVista As System.Windows.Forms.TextBox
+    Friend WithEvents txtAtacado As System.Windows.Forms.TextBox
+    Friend WithEvents txtPromocao As System.Windows.Forms.TextBox
+    Friend WithEvents txtTabela As System.Windows.Forms.TextBox
+    Friend WithEvents txtAVista As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustoMedio As System.Windows.Forms.TextBox
+    Friend WithEvents txtMargemPromocao As System.Windows.Forms.TextBox
+    Friend WithEvents txtQteMin As System.Windows.Forms.TextBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewMovimento As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewEntradas As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewAjuste As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewCompras As System.Windows.Forms.DataGridView
+    Friend WithEvents Novo As System.Windows.Forms.ToolBarButton
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtReferencia As System.Windows.Forms.TextBox
+    Friend WithEvents txtCodBarras As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtComplemento As System.Windows.Forms.TextBox
+    Friend WithEvents txtDescricao As System.Windows.Forms.TextBox
+    Friend WithEvents txtCodigo As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents DataGridViewReserva As DataGridView
+    Friend WithEvents Relatórios As ToolBarButton
+    Friend WithEvents Procura2 As ToolBarButton
+    Friend WithEvents RegistroAnterior As ToolBarButton
+    Friend WithEvents ProximoRegistro As ToolBarButton
+End Class
