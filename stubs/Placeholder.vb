@@ -1,0 +1,2 @@
+Module PlaceholderTemp
+End Module

@@ -1,0 +1,6 @@
+Public Class DataSetTests
+    <Fact>
+    Public Sub Placeholder()
+        Assert.True(True)
+    End Sub
+End Class
