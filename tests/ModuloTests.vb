@@ -3,8 +3,8 @@ Imports Produtos
 Public Class ModuloTests
     <Fact>
     Public Sub Ean13ConfereDigito()
-        Assert.True(Ean13("7891000315507"))
-        Assert.False(Ean13("7891000315508"))
+        Assert.True(Ean13("7891234567895"))
+        Assert.False(Ean13("7891234567899"))
     End Sub
 
     <Fact>
