@@ -25,16 +25,13 @@ Namespace BLL
     Friend Class Registro
         Friend Shared Function Ler(Of T As New)(ByVal Conexao As String, ByVal Sql As String, ByVal Valor As Object) As T
             Dim dt As New DataTable
-            Using cn As New OleDb.OleDbConnection(Conexao)
-                Dim da As New OleDb.OleDbDataAdapter(Sql, cn)
-                da.SelectCommand.Parameters.AddWithValue("?", Valor)
-                da.Fill(dt)
-            End Using
+            Dim da As New OleDb.OleDbDataAdapter(Sql, New OleDb.OleDbConnection(Conexao))
+            da.SelectCommand.Parameters.AddWithValue("?", Valor)
+            da.Fill(dt)
             If dt.Rows.Count = 0 Then Return Nothing
             Dim obj As New T
             For Each c As DataColumn In dt.Columns
                 Dim p = GetType(T).GetProperty(c.ColumnName, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
-                If c.ColumnName.ToLower = "empresa" Then p = GetType(T).GetProperty("NomeDaEmpresa")
                 If p Is Nothing Then Continue For
                 Dim v = dt.Rows(0)(c)
                 If p.PropertyType Is GetType(Object) Then

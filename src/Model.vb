@@ -16,7 +16,7 @@ Namespace Model
         Public Property cfop As String
         Public Property cest As String
         Public Property estoque_figura As String
-        Public Property estoque_grade As String
+        Public Property estoque_grade As Boolean
         Public Property Combustível As String
         Public Property DescANP As String
         Public Property ValidadeDias As String
@@ -38,27 +38,27 @@ Namespace Model
         Public Property IBS_CST As String
         Public Property IBS_AliqIBS As String
         Public Property IBS_AliqCBS As String
-        Public Property estoque_avista As Double
-        Public Property estoque_tabela As Double
-        Public Property estoque_promocao As Double
-        Public Property estoque_desconto As Double
-        Public Property estoque_icms As Double
-        Public Property Percomissao As Double
-        Public Property estoque_custoMédio As Double
-        Public Property estoque_CustoReposição As Double
-        Public Property estoque_ultcusto As Double
-        Public Property Estoque_Anterior As Double
-        Public Property entradas As Double
-        Public Property Saídas As Double
-        Public Property tributo As Double
-        Public Property tributoST As Double
-        Public Property Altura As Double
-        Public Property Largura As Double
-        Public Property Comprimento As Double
-        Public Property ICMSCompra As Double
-        Public Property estoque_margem As Double
-        Public Property estoque_margem2 As Double
-        Public Property estoque_margem3 As Double
+        Public Property estoque_avista As Decimal
+        Public Property estoque_tabela As Decimal
+        Public Property estoque_promocao As Decimal
+        Public Property estoque_desconto As Decimal
+        Public Property estoque_icms As Decimal
+        Public Property Percomissao As Decimal
+        Public Property estoque_custoMédio As Decimal
+        Public Property estoque_CustoReposição As Decimal
+        Public Property estoque_ultcusto As Decimal
+        Public Property Estoque_Anterior As Decimal
+        Public Property entradas As Decimal
+        Public Property Saídas As Decimal
+        Public Property tributo As Decimal
+        Public Property tributoST As Decimal
+        Public Property Altura As Decimal
+        Public Property Largura As Decimal
+        Public Property Comprimento As Decimal
+        Public Property ICMSCompra As Decimal
+        Public Property estoque_margem As Decimal
+        Public Property estoque_margem2 As Decimal
+        Public Property estoque_margem3 As Decimal
         Public Property estoque_linha As Integer
         Public Property estoque_setor As Integer
         Public Property estoque_marca As Integer

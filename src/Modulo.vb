@@ -91,7 +91,7 @@ Module Modulo
     End Function
 
     Public Function ConverteDataSQL(ByVal Texto As String) As String
-        Return Format(CDate(Texto), "yyyy-MM-dd")
+        Return Format(CDate(Texto), "yyyy-MM-dd HH:mm:ss")
     End Function
 
     Public Function FormatarData(ByVal Data As Date) As String
