@@ -1,3 +1,4 @@
+Imports Mono.Data.Sqlite
 Imports Produtos
 
 Public Class ModuloTests
@@ -22,5 +23,35 @@ Public Class ModuloTests
         Assert.Equal("", Fu_le_Meuini("Sistema", "ValidadeIBPT", 15))
         Assert.Equal(8, File.ReadAllLines(ArquivoIni).Length)
         File.Delete(ArquivoIni)
+    End Sub
+
+    Private Sub Executar(ByVal Banco As String, ByVal Comando As String)
+        Using c As New SqliteConnection("Data Source=" & Banco)
+            c.Open()
+            Using cm = c.CreateCommand()
+                cm.CommandText = Comando
+                cm.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProdutoEEmpresaLocalizadosOuNao()
+        Dim banco = CriarBanco(App_Path() & "modulo01.mdb", "Dados")
+        Executar(banco, "insert into produtos (estoque_codigo, estoque_descrição, Entradas, estoque_grade) values ('00001', 'Caneta', 5, 1)")
+        ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & banco
+        Dim p = New BLL.Produtos().ConsultarProdutoPorCódigo("00001")
+        Assert.Equal("Caneta", p.estoque_descrição)
+        Assert.Equal(5D, p.entradas)
+        Assert.True(p.estoque_grade)
+        Assert.True(IsDBNull(p.estoque_Cadastro))
+        Assert.Null(New BLL.Produtos().ConsultarProdutoPorCódigo("00002"))
+
+        CriarBanco(App_Path() & "Empresa.mdb", "Empresa")
+        Executar(App_Path() & "Empresa.mdb", "insert into empresa (Código, NomeDaEmpresa, j, BancoDeDados) values (1, 'Loja Um', 'NOSSA LOJA', '" & banco & "')")
+        Dim e = New BLL.Empresa().ConsultarEmpresaPorCódigo("1")
+        Assert.Equal("Loja Um", e.NomeDaEmpresa)
+        Assert.Equal(banco, e.BancoDeDados)
+        Assert.Null(New BLL.Empresa().ConsultarEmpresaPorCódigo(2))
     End Sub
 End Class
