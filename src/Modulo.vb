@@ -21,9 +21,9 @@ Module Modulo
     Public Property PermissãoParaExcluir As Boolean
     Public Property PermissãoParaConsultar As Boolean
 
-    ''' <summary>Pasta do programa, terminada pelo separador.</summary>
+    ''' <summary>Pasta do programa, terminada por "\".</summary>
     Public Function App_Path() As String
-        Return IO.Path.GetFullPath(AppDomain.CurrentDomain.BaseDirectory).TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
+        Return IO.Path.GetFullPath(AppDomain.CurrentDomain.BaseDirectory).TrimEnd("/"c, "\"c) & "\"
     End Function
 
     Private Function ChaveDaLinha(ByVal linha As String) As String
