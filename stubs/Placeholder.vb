@@ -1,2 +1,0 @@
-Module PlaceholderTemp
-End Module
