@@ -30,10 +30,9 @@ Namespace Global.System.Data.OleDb
             Dim arquivo = Valor("Data Source").Replace("\", "/")
             If Valor("Provider").ToUpper.StartsWith("SQLOLEDB") Then
                 Dim pasta = If(Environment.GetEnvironmentVariable("PRODUTOS_SQLSERVER_DIR"), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sqlserver"))
-                IO.Directory.CreateDirectory(pasta)
                 arquivo = IO.Path.Combine(pasta, Valor("Initial Catalog") & ".db")
             End If
-            Lite = New SqliteConnection("Data Source=" & arquivo)
+            Lite = New SqliteConnection("Data Source=" & arquivo & ";FailIfMissing=True")
             Lite.Open()
         End Sub
 
@@ -183,12 +182,13 @@ Namespace Global.System.Data.OleDb
             Return If(TypeOf v Is Decimal, CType(v, Decimal).ToString(CultureInfo.InvariantCulture), "'" & v & "'")
         End Function
 
-        ' Text that the code builds in the program's culture: dates ("25/12/2024 10:30:00") are
-        ' stored as yyyy-MM-dd HH:mm:ss, numbers with a decimal comma ("1.234,56") as numbers.
+        ' Text that the code builds in the program's culture: dates ("25/12/2024 10:30:00",
+        ' "2024-12-25") as yyyy-MM-dd HH:mm:ss, as Mono.Data.Sqlite stores a Date; numbers with a
+        ' decimal comma ("1.234,56") as numbers.
         Function Valor(v As Object) As Object
             Dim s = TryCast(v, String)
             If s Is Nothing Then Return v
-            If Regex.IsMatch(s, "^\d{1,2}/\d{1,2}/\d{4}( \d{1,2}:\d{2}(:\d{2})?)?$") Then Return Date.Parse(s).ToString("yyyy-MM-dd HH:mm:ss")
+            If Regex.IsMatch(s, "^(\d{1,2}/\d{1,2}/\d{4}|\d{4}-\d{2}-\d{2})( \d{1,2}:\d{2}(:\d{2})?)?$") Then Return Date.Parse(s).ToString("yyyy-MM-dd HH:mm:ss")
             If Regex.IsMatch(s, "^-?(\d{1,3}(\.\d{3})+|\d+),\d+$") Then Return Decimal.Parse(s)
             Return s
         End Function
