@@ -1,0 +1,26 @@
+Imports System.Reflection
+
+' Answers the message boxes (MsgBox) a test brings up: each one is closed with the given answer
+' and its text kept in Textos. Under Mono a message box is a form listed in Application.OpenForms.
+Friend Class Caixas
+    Implements IDisposable
+    Public ReadOnly Textos As New List(Of String)
+    Public Resposta As DialogResult
+    Private WithEvents Relogio As New Timer With {.Interval = 50}
+
+    Sub New(Optional resposta As DialogResult = DialogResult.Yes)
+        Me.Resposta = resposta
+        Relogio.Start()
+    End Sub
+
+    Private Sub Relogio_Tick(sender As Object, e As EventArgs) Handles Relogio.Tick
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+            Textos.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            f.DialogResult = Resposta
+        Next
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        Relogio.Dispose()
+    End Sub
+End Class
