@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' The tests share the module's globals (ConnectionString, senhadesconto, ...): one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Answers the message boxes (MsgBox) a test brings up: each one is closed with the given answer
 ' and its text kept in Textos. Under Mono a message box is a form listed in Application.OpenForms.
 Friend Class Caixas
