@@ -4,6 +4,7 @@ Imports Mono.Data.Sqlite
 Friend Module TestDb
     ''' <summary>Creates (anew) the file caminho from schema\&lt;esquema&gt;.sql and returns its path.</summary>
     Function CriarBanco(caminho As String, esquema As String) As String
+        If Produtos.Conexao IsNot Nothing Then Produtos.Conexao.Close()
         If File.Exists(caminho) Then File.Delete(caminho)
         Using c As New SqliteConnection("Data Source=" & caminho)
             c.Open()
