@@ -14,32 +14,31 @@ Public Class FrmIBPT
             Return False
         End If
         Dim Validade As String = linhas(1).Split(";"c)(9).Trim
+        Dim cn As New OleDb.OleDbConnection(ConnectionStringImposto)
         Try
-            Using cn As New OleDb.OleDbConnection(ConnectionStringImposto)
-                cn.Open()
-                Dim tr = cn.BeginTransaction()
-                Dim comando As New OleDb.OleDbCommand("delete from IBPT", cn, tr)
-                comando.ExecuteNonQuery()
-                comando.CommandText = "insert into IBPT (codigo,ex,tipo,descricao,nacionalfederal,importadosfederal,estadual,municipal,vigenciainicio,vigenciafim,chave,versao,fonte) values (?,?,?,?,?,?,?,?,?,?,?,?,?)"
-                For Each linha In linhas.Skip(1)
-                    Dim campos = linha.Split(";"c)
-                    comando.Parameters.Clear()
-                    For i = 0 To 12
-                        If i >= 4 And i <= 7 Then
-                            comando.Parameters.AddWithValue("?", Val(campos(i)))
-                        ElseIf i = 8 Or i = 9 Then
-                            comando.Parameters.AddWithValue("?", CDate(campos(i)))
-                        Else
-                            comando.Parameters.AddWithValue("?", campos(i).Trim)
-                        End If
-                    Next
-                    comando.ExecuteNonQuery()
+            cn.Open()
+            Dim comando As New OleDb.OleDbCommand("delete from IBPT", cn)
+            comando.ExecuteNonQuery()
+            comando.CommandText = "insert into IBPT (codigo,ex,tipo,descricao,nacionalfederal,importadosfederal,estadual,municipal,vigenciainicio,vigenciafim,chave,versao,fonte) values (?,?,?,?,?,?,?,?,?,?,?,?,?)"
+            For Each linha In linhas.Skip(1)
+                Dim campos = linha.Split(";"c)
+                comando.Parameters.Clear()
+                For i = 0 To 12
+                    If i >= 4 And i <= 7 Then
+                        comando.Parameters.AddWithValue("?", Val(campos(i)))
+                    ElseIf i = 8 Or i = 9 Then
+                        comando.Parameters.AddWithValue("?", CDate(campos(i)))
+                    Else
+                        comando.Parameters.AddWithValue("?", campos(i).Trim)
+                    End If
                 Next
-                tr.Commit()
-            End Using
+                comando.ExecuteNonQuery()
+            Next
         Catch ex As Exception
             MsgBox("Erro ao carregar a tabela IBPT: " & ex.Message, MsgBoxStyle.Critical, "Tabela IBPT")
             Return False
+        Finally
+            cn.Close()
         End Try
         EscreveIni("Produtos", "ValidadeIBPT", Validade)
         Return True

@@ -2,11 +2,9 @@ Public Class FrmTransferirEstoque
 
     Private Sub FrmTransferirEstoque_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dt As New DataTable
-        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & App_Path() & "Empresa.mdb;User Id=admin;Password=;")
-            Dim da As New OleDb.OleDbDataAdapter("select código, empresa from empresa where código <> ? order by código", cn)
-            da.SelectCommand.Parameters.AddWithValue("?", CódigoDaEmpresa)
-            da.Fill(dt)
-        End Using
+        Dim da As New OleDb.OleDbDataAdapter("select código, empresa from empresa where código <> ? order by código", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & App_Path() & "Empresa.mdb;User Id=admin;Password=;"))
+        da.SelectCommand.Parameters.AddWithValue("?", CódigoDaEmpresa)
+        da.Fill(dt)
         ComboEmpresa.DisplayMember = "empresa"
         ComboEmpresa.ValueMember = "código"
         ComboEmpresa.DataSource = dt
@@ -49,12 +47,14 @@ Public Class FrmTransferirEstoque
 
     ''' <summary>Soma a quantidade à coluna (entradas ou saídas) do produto; devolve as linhas alteradas.</summary>
     Private Function Movimentar(ByVal Conexão As String, ByVal Coluna As String, ByVal Qtde As Double, ByVal Codigo As String) As Integer
-        Using cn As New OleDb.OleDbConnection(Conexão)
-            Dim comando As New OleDb.OleDbCommand("update produtos set " & Coluna & " = " & Coluna & " + ? where estoque_codigo = ?", cn)
-            comando.Parameters.AddWithValue("?", Qtde)
-            comando.Parameters.AddWithValue("?", Codigo)
-            cn.Open()
+        Dim comando As New OleDb.OleDbCommand("update produtos set " & Coluna & " = " & Coluna & " + ? where estoque_codigo = ?", New OleDb.OleDbConnection(Conexão))
+        comando.Parameters.AddWithValue("?", Qtde)
+        comando.Parameters.AddWithValue("?", Codigo)
+        comando.Connection.Open()
+        Try
             Return comando.ExecuteNonQuery()
-        End Using
+        Finally
+            comando.Connection.Close()
+        End Try
     End Function
 End Class
