@@ -6,6 +6,13 @@ Partial Public Class CatalogoProdutos
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        oProdutos = New BLL.Produtos
+        OEmpresas = New BLL.Empresa
+    End Sub
+
 #End Region
 
 End Class

@@ -1,4 +1,4 @@
-Public Class PreviewEtiqueta
+Public Class FrmEtiquetas
     ''' <summary>
     ''' These values are copied once, when the form is created, so later edits in the catalogue do
     ''' not reach this label until a new window is opened.
