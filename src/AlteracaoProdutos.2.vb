@@ -3,11 +3,11 @@ Imports System.Data.OleDb
 Partial Public Class AlteracaoProdutos
     Inherits System.Windows.Forms.Form
 
-    Private Sub btsair_Click(sender As Object, e As EventArgs)
+    Private Sub btsair_Click(sender As Object, e As EventArgs) Handles btSair.Click
         Me.Close()
     End Sub
 
-    Private Sub btlimpartela_Click(sender As Object, e As EventArgs)
+    Private Sub btlimpartela_Click(sender As Object, e As EventArgs) Handles btLimpar.Click
         txtCodigo1.Text = ""
         txtCodigo2.Text = ""
         txtReferencia1.Text = ""
@@ -70,7 +70,7 @@ Partial Public Class AlteracaoProdutos
         txtCodigo1.Focus()
     End Sub
 
-    Private Sub AlteracaoProdutos_Load(sender As Object, e As EventArgs)
+    Private Sub AlteracaoProdutos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CheckPorCódigo.Select()
         EncheCombo(txtLinha, "select * from linha", "Linha_descricao", "linha_codigo")
         EncheCombo(txtSetor, "select * from setor", "setor_descricao", "setor_codigo")

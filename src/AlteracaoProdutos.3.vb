@@ -6,7 +6,7 @@ Imports Produtos.Model
 Partial Public Class AlteracaoProdutos
     Inherits System.Windows.Forms.Form
 
-    Private Sub btProcessar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btProcessar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btProcessar.Click
         Dim i, LinhaSelecionada, p As Integer
         Dim Codigo As String
         Dim Soma, K, R As Integer

@@ -11,6 +11,11 @@ Partial Public Class AlteracaoProdutos
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
     ''' Every control is declared WithEvents. If one of these fields is given a new control, any
     ''' handler bound with Handles moves to the new instance and the old one stops raising it.

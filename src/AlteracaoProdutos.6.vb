@@ -1,0 +1,39 @@
+Partial Public Class AlteracaoProdutos
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>Põe em ws_codigocombo o código da linha de Tabela cuja descrição é Texto ("0" se nenhuma).</summary>
+    Sub VerificarCombos(ByVal Tabela As String, ByVal Texto As String, ByVal Campo As String, ByVal CampoCódigo As String)
+        ws_codigocombo = "0"
+        Conexao = New OleDb.OleDbConnection(ConnectionString)
+        cmd = New OleDb.OleDbCommand("select " & CampoCódigo & " from " & Tabela & " where " & Campo & "=?", Conexao)
+        cmd.Parameters.AddWithValue("@descricao", Trim(Texto))
+        Try
+            Conexao.Open()
+            MyDR = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            If MyDR.Read Then ws_codigocombo = MyDR(0).ToString
+            MyDR.Close()
+        Catch ex As Exception
+            MsgBox("Erro na Busca de " & Tabela & ". " & Err.Description, MsgBoxStyle.Critical, "ERRO")
+        End Try
+    End Sub
+
+    ''' <summary>Exclui os produtos filtrados sem venda desde DataUltimaVenda, e seus movimentos.</summary>
+    Sub ExcluirProdutosSemVenda()
+        Dim Produtos As String = " from produtos " & ws_filtrados & " and estoque_ultvenda < ?"
+        Conexao = New OleDb.OleDbConnection(ConnectionString)
+        Try
+            Conexao.Open()
+            cmd = New OleDb.OleDbCommand("delete from movimento where codpro in (select estoque_codigo" & Produtos & ")", Conexao)
+            cmd.Parameters.AddWithValue("@data", DataUltimaVenda.Value)
+            cmd.ExecuteNonQuery()
+            cmd = New OleDb.OleDbCommand("delete" & Produtos, Conexao)
+            cmd.Parameters.AddWithValue("@data", DataUltimaVenda.Value)
+            Registros = cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("Erro durante exclusão dos produtos. " & Err.Description, MsgBoxStyle.Critical)
+        Finally
+            Conexao.Close()
+        End Try
+    End Sub
+
+End Class
