@@ -17,7 +17,8 @@ Partial Public Class CatalogoProdutos
     End Sub
 
     Private Sub catalogoProdutos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        ' Mono's Application.Exit closes this form again: only the first close ends the program.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub CatalogoProdutos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -67,7 +68,7 @@ Partial Public Class CatalogoProdutos
             textbox1.Text = MyDR.Item("Qteprodutos") & " Produtos "
         End If
 
-        If Dir$(App_Path() & "\produtos.ex") <> "" Then
+        If Dir$(App_Path() & "\Produtos.ex") <> "" Then
             Dim Datahora As Date = FileDateTime(App_Path() & "\Produtos.ex")
             Text = Text & " - " & Datahora & " - Empresa: " & EMpresas.Código + " - " + EMpresas.j
         End If

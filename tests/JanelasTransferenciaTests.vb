@@ -8,15 +8,6 @@ Public Class JanelasTransferenciaTests
         Return "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & banco
     End Function
 
-    Private Shared Function Ler(banco As String, sql As String, ParamArray valores() As Object) As DataTable
-        Dim t As New DataTable
-        Using c As New SqliteConnection("Data Source=" & banco), comando As New SqliteCommand(sql, c)
-            For Each v In valores : comando.Parameters.Add(New SqliteParameter With {.Value = v}) : Next
-            Call New SqliteDataAdapter(comando).Fill(t)
-        End Using
-        Return t
-    End Function
-
     <Fact>
     Public Sub IBPTCarregaArquivoEGravaValidade()
         ArquivoIni = Path.GetTempFileName()

@@ -25,20 +25,10 @@ Public Class ModuloTests
         File.Delete(ArquivoIni)
     End Sub
 
-    Private Sub Executar(ByVal Banco As String, ByVal Comando As String)
-        Using c As New SqliteConnection("Data Source=" & Banco)
-            c.Open()
-            Using cm = c.CreateCommand()
-                cm.CommandText = Comando
-                cm.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     <Fact>
     Public Sub ProdutoEEmpresaLocalizadosOuNao()
         Dim banco = CriarBanco(App_Path() & "modulo01.mdb", "Dados")
-        Executar(banco, "insert into produtos (estoque_codigo, estoque_descrição, Entradas, estoque_grade) values ('00001', 'Caneta', 5, 1)")
+        Ler(banco, "insert into produtos (estoque_codigo, estoque_descrição, Entradas, estoque_grade) values ('00001', 'Caneta', 5, 1)")
         ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & banco
         Dim p = New BLL.Produtos().ConsultarProdutoPorCódigo("00001")
         Assert.Equal("Caneta", p.estoque_descrição)
@@ -48,7 +38,7 @@ Public Class ModuloTests
         Assert.Null(New BLL.Produtos().ConsultarProdutoPorCódigo("00002"))
 
         CriarBanco(App_Path() & "Empresa.mdb", "Empresa")
-        Executar(App_Path() & "Empresa.mdb", "insert into empresa (Código, NomeDaEmpresa, j, BancoDeDados) values (1, 'Loja Um', 'NOSSA LOJA', '" & banco & "')")
+        Ler(App_Path() & "Empresa.mdb", "insert into empresa (Código, NomeDaEmpresa, j, BancoDeDados) values (1, 'Loja Um', 'NOSSA LOJA', '" & banco & "')")
         Dim e = New BLL.Empresa().ConsultarEmpresaPorCódigo("1")
         Assert.Equal("Loja Um", e.NomeDaEmpresa)
         Assert.Equal(banco, e.BancoDeDados)
