@@ -302,6 +302,9 @@ Partial Public Class CatalogoProdutos
         txtCodigo.Enabled = False
         ' Closes the shared connection in case the lookups above left it open.
         If Conexao.State = ConnectionState.Open Then Conexao.Close()
+        VerificarDataGridviewCompras()
+        VerificarDataGridviewEntradas()
+        VerificarDataGridviewAjuste()
     End Sub
 #End Region
 

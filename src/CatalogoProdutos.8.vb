@@ -132,7 +132,7 @@ Partial Public Class CatalogoProdutos
         DataGridViewAjuste.Columns(1).Width = 70
         DataGridViewAjuste.Columns(2).Width = 70
         DataGridViewAjuste.Columns(3).Width = 80
-        DataGridViewAjuste.Columns("obs").Width = 300
+        DataGridViewAjuste.Columns("Obs").Width = 300
 
         DataGridViewAjuste.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridViewAjuste.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
