@@ -79,7 +79,6 @@ Partial Public Class CatalogoProdutos
         DataGridViewCompras.Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridViewCompras.Columns(8).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        Conexao = Nothing
 
     End Sub
 
@@ -137,7 +136,6 @@ Partial Public Class CatalogoProdutos
         DataGridViewAjuste.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridViewAjuste.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        Conexao = Nothing
 
     End Sub
 
@@ -238,7 +236,6 @@ Partial Public Class CatalogoProdutos
         DataGridViewEntradas.Columns(12).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
         DataGridViewEntradas.Columns(13).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        Conexao = Nothing
         Cursor = Cursors.Default
 
     End Sub

@@ -2,16 +2,22 @@ Imports System.Reflection
 Imports Produtos
 
 Public Class CatalogoTests
+    ''' <summary>Raises an event of a control as its On... method does (toolbar buttons, keys, clicks).</summary>
+    Private Shared Sub Levantar(c As Object, metodo As String, e As EventArgs)
+        c.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
     Private Shared Sub Clicar(f As CatalogoProdutos, b As ToolBarButton)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.ToolBar1, {New ToolBarButtonClickEventArgs(b)})
+        Levantar(f.ToolBar1, "OnButtonClick", New ToolBarButtonClickEventArgs(b))
     End Sub
 
     Private Shared Sub Tecla(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        Levantar(c, "OnKeyDown", New KeyEventArgs(k))
     End Sub
 
-    ''' <summary>Company 1 with three products; 00002 has a purchase, an entry and an adjustment.</summary>
+    ''' <summary>Company 1 (windows of earlier tests gone) with three products; 00002 has a purchase, an entry and an adjustment.</summary>
     Private Shared Function Loja(Optional sql As Boolean = False) As String
+        For Each x In Application.OpenForms.OfType(Of CatalogoProdutos).ToList : x.Dispose() : Next
         Dim banco = NovaLoja(sql)
         Ler(banco, "insert into linha values (1, 'Escolar')")
         Ler(banco, "insert into unidade values (1, 'UN')")
@@ -47,6 +53,60 @@ Public Class CatalogoTests
             Assert.Equal("00002", f.txtCodigo.Text)
             Assert.Empty(c.Textos)
         End Using
-        f.Hide()
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AchaPeloCodigoDigitadoEPelasDuasPesquisas()
+        Loja()
+        Dim f = InicioTests.AbrirCatalogo()
+        Using c As New Caixas
+            f.txtCodigo.Text = "2"
+            Tecla(f.txtCodigo, Keys.Enter)
+            Assert.Equal({"00002", "Lápis"}, {f.txtCodigo.Text, f.txtDescricao.Text})
+            Tecla(f, Keys.F2)
+            Assert.Equal({"", ""}, {f.txtCodigo.Text, f.txtDescricao.Text})
+            f.txtCodigo.Text = "9"
+            Tecla(f.txtCodigo, Keys.Enter)
+            Assert.Equal({"Produto não Localizado."}, c.Textos)
+            For Each b In {f.Pesquisar, f.ToolBarButton1}
+                Clicar(f, b)
+                Dim p = Application.OpenForms.OfType(Of procuraprodutos).Single
+                Assert.Equal(b Is f.ToolBarButton1, TypeOf p Is procuraprodutos2)
+                p.txtPesquisa.Text = "Borr"
+                p.Escolher()
+                Assert.Equal("00003", f.txtCodigo.Text)
+                Clicar(f, f.ToolBarButton15)
+                Assert.Equal({"", ""}, {f.txtCodigo.Text, f.txtDescricao.Text})
+            Next
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub NovoESalvarIncluiEAlteraEGravaLog(sql As Boolean)
+        Dim banco = Loja(sql)
+        Ler(App_Path() & "sqlserver/ImpostoIBPT.db", "insert into ibpt (codigo, ex, tipo, descricao, nacionalfederal, importadosfederal) values ('96082000', '', '0', 'Marcadores', 13.45, 20.1)")
+        File.Delete(App_Path() & "LOGProdutos.dat")
+        Dim f = InicioTests.AbrirCatalogo()
+        Using c As New Caixas
+            Clicar(f, f.Novo)
+            f.txtDescricao.Text = "Marcador" : f.txtReferencia.Text = "MK-1" : f.txtAVista.Text = "4,90" : f.txtNCM.Text = "9608.20.00"
+            f.txtOrigem.Text = "0 - Nacional" : f.txtSit2.Text = "00 - Tributada Integralmente" : f.txtLinha.Text = "Escolar"
+            Levantar(f.ValidaNcm, "OnClick", EventArgs.Empty)
+            Clicar(f, f.Salvar)
+            Assert.Equal({"00004", "4,90", "13,45", "20,10", "Escolar", "UN"}, {f.txtCodigo.Text, f.txtAVista.Text, f.Tributo.Text, f.TributoST.Text, f.txtLinha.Text, f.txtUnidade.Text})
+            f.txtAVista.Text = "5,10"
+            Tecla(f, Keys.F10)
+            Assert.Equal({"Operação concluída.", "Operação concluída."}, c.Textos)
+        End Using
+        Dim p = Ler(banco, "select * from produtos where estoque_codigo = '00004'").Rows(0)
+        Assert.Equal("Marcador|MK-1|5,1|96082000|000|1|13,45|20,1", String.Join("|", {p("estoque_descrição"), p("estoque_referência"), p("estoque_avista"), p("NCM"), p("SitTributária"), p("estoque_linha"), p("tributo"), p("tributoST")}))
+        Dim log = File.ReadAllText(App_Path() & "LOGProdutos.dat")
+        Assert.Contains("Salvando Produto. 00004 - insert into produtos", log)
+        Assert.Contains("Salvando Produto. 00004 - update produtos", log)
+        f.Dispose()
     End Sub
 End Class

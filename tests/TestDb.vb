@@ -33,6 +33,7 @@ Friend Module TestDb
     ''' (company 1, user 999). Returns the company database's file.
     ''' </summary>
     Function NovaLoja(Optional sql As Boolean = False) As String
+        TipoBcoDados = ""
         ArquivoIni = App_Path() & "estoque.ini"
         File.WriteAllLines(ArquivoIni, {"[Sistema]", "DecimalValor=2", "[Produtos]", "ValidadeIBPT=31/12/2099", "ListarEstoqueMinimo=N"})
         Dim pasta = Directory.CreateDirectory(App_Path() & "sqlserver").FullName
