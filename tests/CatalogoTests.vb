@@ -109,4 +109,29 @@ Public Class CatalogoTests
         Assert.Contains("Salvando Produto. 00004 - update produtos", log)
         f.Dispose()
     End Sub
+
+    <Theory>
+    <InlineData("txtDescricao", "", "Favor Informar Descrição do Produto.")>
+    <InlineData("txt_IBS_cClassTrib", "12345", "Atenção! verificar IBS_cClassTrib, deve conter 6 digitos.")>
+    <InlineData("combo_IBS_CST", "12", "Atenção! verificar IBS_CST, deve conter 3 digitos.")>
+    <InlineData("txtCodigo", "123456", "Tamanho máximo do código do produto são 5 dígitos e apenas números.")>
+    <InlineData("txtReferencia", "00002", "Referência inválida, já existe código de produto com esta referência: 00002 Lápis")>
+    <InlineData("Tributo", "", "Atenção! validar NCM para cálculo do Imposto IBPT.")>
+    <InlineData("txtCest", "12345", "Atenção! verificar código CEST, deve conter 7 digitos.")>
+    <InlineData("txtNCM", "9608.20", "Verificar NCM, tamanho de 8 números.")>
+    <InlineData("txtCest", "12.345.6", "Verificar CEST, tamanho de 7 números, operação cancelada.")>
+    Public Sub SalvarParaEmCadaCheckQueBloqueia(campo As String, valor As String, mensagem As String)
+        Dim banco = Loja()
+        EscreveIni("Produtos", "ReformaTributaria", "S")
+        Dim f = InicioTests.AbrirCatalogo()
+        Using c As New Caixas
+            Clicar(f, f.Novo)
+            f.txtDescricao.Text = "Marcador" : f.txtNCM.Text = "96082000" : f.Tributo.Text = "13,45" : f.TributoST.Text = "20,10"
+            f.Controls.Find(campo, True).Single.Text = valor
+            Clicar(f, f.Salvar)
+            Assert.Equal(mensagem, c.Textos.Last)
+        End Using
+        Assert.Equal(3L, Ler(banco, "select count(*) from produtos").Rows(0)(0))
+        f.Dispose()
+    End Sub
 End Class
