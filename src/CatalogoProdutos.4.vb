@@ -10,9 +10,9 @@ Partial Public Class CatalogoProdutos
     Private Sub CatalogoProdutos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then Process.Start("http://www.garmevio.example/Manual%20-%20Garmevio_arquivos/Page554.htm")
         If e.KeyCode = Keys.F2 Then LimparCampos()
-        If e.KeyCode = Keys.F3 Then ExcluirProduto()
+        If e.KeyCode = Keys.F3 Then ToolBar1_ButtonClick(ToolBar1, New ToolBarButtonClickEventArgs(Excluir1))
         If e.KeyCode = Keys.F4 Then procuraprodutos.Show()
-        If e.KeyCode = Keys.F10 Then SalvarProduto()
+        If e.KeyCode = Keys.F10 Then ToolBar1_ButtonClick(ToolBar1, New ToolBarButtonClickEventArgs(Salvar))
         If e.KeyCode = Keys.F12 Then End
     End Sub
 

@@ -134,4 +134,46 @@ Public Class CatalogoTests
         Assert.Equal(3L, Ler(banco, "select count(*) from produtos").Rows(0)(0))
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub ExcluirPedeConfirmacaoEGravaLog()
+        Dim banco = Loja()
+        Dim f = InicioTests.AbrirCatalogo()
+        Using c As New Caixas(DialogResult.No)
+            f.txtCodigo.Text = "2"
+            Tecla(f.txtCodigo, Keys.Enter)
+            Clicar(f, f.Excluir1)
+            Assert.Equal("Lápis", f.txtDescricao.Text)
+            c.Resposta = DialogResult.Yes
+            Tecla(f, Keys.F3)
+            Assert.Equal({"Confirma Exclusão do Produto 00002 - Lápis ?", "Confirma Exclusão do Produto 00002 - Lápis ?", "Produto Excluído."}, c.Textos)
+        End Using
+        Assert.Equal({"", True}, {f.txtDescricao.Text, f.txtCodigo.Enabled})
+        Assert.Equal(0, Ler(banco, "select * from produtos where estoque_codigo = '00002'").Rows.Count)
+        Assert.Contains("Excluindo Produto. 00002", File.ReadAllText(App_Path() & "LOGProdutos.dat"))
+        f.Dispose()
+    End Sub
+
+    <Theory>
+    <InlineData(1, 0)>
+    <InlineData(0, 1)>
+    Public Sub UsuarioSalvaEExcluiSoComAPermissaoDaFuncao13(altera As Integer, exclui As Integer)
+        Dim banco = Loja()
+        Ler(banco, "insert into usuario values (5, 'JOAO', '')")
+        Ler(banco, "insert into permissao values (5, 13, ?, ?, 1)", altera, exclui)
+        SaveSetting("Garmevio", "Usuário", "CódigoDoUsuário", "5")
+        Dim f = InicioTests.AbrirCatalogo()
+        Using c As New Caixas
+            f.txtCodigo.Text = "2"
+            Tecla(f.txtCodigo, Keys.Enter)
+            f.txtDescricao.Text = "Lápis HB"
+            Tecla(f, Keys.F10)
+            Tecla(f, Keys.F3)
+            Assert.Equal(altera = 0, c.Textos.Contains("Usuário Não tem Permissão Para Alterar."))
+            Assert.Equal(exclui = 0, c.Textos.Contains("Usuário Não tem Permissão Para Excluir."))
+        End Using
+        Assert.Contains("Usuário: 5-JOAO", f.Text)
+        Assert.Equal(If(exclui = 1, "", If(altera = 1, "Lápis HB", "Lápis")), String.Join("", Ler(banco, "select estoque_descrição from produtos where estoque_codigo = '00002'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        f.Dispose()
+    End Sub
 End Class
