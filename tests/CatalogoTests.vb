@@ -93,6 +93,8 @@ Public Class CatalogoTests
         Dim f = InicioTests.AbrirCatalogo()
         Using c As New Caixas
             Clicar(f, f.Novo)
+            f.txtNCM.Text = "99999999"
+            Levantar(f.ValidaNcm, "OnClick", EventArgs.Empty)
             f.txtDescricao.Text = "Marcador" : f.txtReferencia.Text = "MK-1" : f.txtAVista.Text = "4,90" : f.txtNCM.Text = "9608.20.00"
             f.txtOrigem.Text = "0 - Nacional" : f.txtSit2.Text = "00 - Tributada Integralmente" : f.txtLinha.Text = "Escolar"
             Levantar(f.ValidaNcm, "OnClick", EventArgs.Empty)
@@ -100,7 +102,7 @@ Public Class CatalogoTests
             Assert.Equal({"00004", "4,90", "13,45", "20,10", "Escolar", "UN"}, {f.txtCodigo.Text, f.txtAVista.Text, f.Tributo.Text, f.TributoST.Text, f.txtLinha.Text, f.txtUnidade.Text})
             f.txtAVista.Text = "5,10"
             Tecla(f, Keys.F10)
-            Assert.Equal({"Operação concluída.", "Operação concluída."}, c.Textos)
+            Assert.Equal({"NCM 99999999 não encontrado na tabela IBPT.", "Operação concluída.", "Operação concluída."}, c.Textos)
         End Using
         Dim p = Ler(banco, "select * from produtos where estoque_codigo = '00004'").Rows(0)
         Assert.Equal("Marcador|MK-1|5,1|96082000|000|1|13,45|20,1", String.Join("|", {p("estoque_descrição"), p("estoque_referência"), p("estoque_avista"), p("NCM"), p("SitTributária"), p("estoque_linha"), p("tributo"), p("tributoST")}))
