@@ -551,7 +551,7 @@ Partial Public Class AlteracaoProdutos
                     cmd.Parameters.AddWithValue("@codbarras", Codigo)
                     cmd.Parameters.AddWithValue("@codigo", DataGridView1.Rows(i).Cells(0).Value.ToString)
                     Registros = cmd.ExecuteNonQuery
-                    p += 1
+                    p += Registros
                 Catch qq As Exception
                     MsgBox("Erro durante atualização do código de barras do produto: " & DataGridView1.Rows(i).Cells(0).Value.ToString & " " & Err.Description)
                 End Try

@@ -217,10 +217,9 @@ Partial Public Class AlteracaoProdutos
         DataGridView1.AllowUserToResizeColumns = False
         DataGridView1.RowsDefaultCellStyle.BackColor = Color.Bisque
         DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Beige
-        ' Column lookup by name ignores case, so "código" finds the Código alias.
-        DataGridView1.Columns("código").Width = 50
-        DataGridView1.Columns("referência").Width = 100
-        DataGridView1.Columns("descrição").Width = 350
+        DataGridView1.Columns("Código").Width = 50
+        DataGridView1.Columns("Referência").Width = 100
+        DataGridView1.Columns("Descrição").Width = 350
         DataGridView1.Columns("UN").Width = 30
         DataGridView1.Columns("CST").Width = 30
         DataGridView1.Columns("NCM").Width = 60
@@ -231,7 +230,7 @@ Partial Public Class AlteracaoProdutos
         DataGridView1.Columns("Ativo").Width = 50
         DataGridView1.Columns("ICMS").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("Minimo").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView1.Columns("icms").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridView1.Columns("ICMS").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("Tributo").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
         DataGridView1.Columns("TributoST").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
         DataGridView1.Columns("Avista").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
@@ -275,6 +274,7 @@ Partial Public Class AlteracaoProdutos
 
         btLimpar.PerformClick()
         TxtFiltroDescrição.Text = ""
+        TxtFiltroNãoDescrição.Text = ""
         txtCodigo1.Text = ""
         txtCodigo2.Text = ""
         txtReferencia1.Text = ""

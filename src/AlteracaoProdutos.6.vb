@@ -36,4 +36,25 @@ Partial Public Class AlteracaoProdutos
         End Try
     End Sub
 
+    ''' <summary>Cada caixa de marcar habilita o campo que ela governa.</summary>
+    Private Sub CheckLinha_CheckedChanged(sender As Object, e As EventArgs) Handles CheckLinha.CheckedChanged, CheckSetor.CheckedChanged, CheckMarca.CheckedChanged, CheckLocal.CheckedChanged,
+            ChkIBSAliquota.CheckedChanged, chkCBSAliquota.CheckedChanged, chkIBSCBS_CST.CheckedChanged, chkIBSCBS_cClassTrib.CheckedChanged
+        ComboLinha.Enabled = CheckLinha.Checked
+        ComboSetor.Enabled = CheckSetor.Checked
+        ComboMarca.Enabled = CheckMarca.Checked
+        ComboLocal.Enabled = CheckLocal.Checked
+        txtIBSAliquota.Enabled = ChkIBSAliquota.Checked
+        txtCBSAliquota.Enabled = chkCBSAliquota.Checked
+        txtIBSCBS_CST.Enabled = chkIBSCBS_CST.Checked
+        txtIBSCBS_cClassTrib.Enabled = chkIBSCBS_cClassTrib.Checked
+    End Sub
+
+    Private Sub TxtFiltroDescrição_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtFiltroDescrição.KeyDown
+        If e.KeyCode = Keys.Enter Then Button1.PerformClick()
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        FrmImportarCSV.Show()
+    End Sub
+
 End Class
