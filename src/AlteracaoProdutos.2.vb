@@ -72,6 +72,7 @@ Partial Public Class AlteracaoProdutos
 
     Private Sub AlteracaoProdutos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CheckPorCódigo.Select()
+        Empresas = Oempresa.ConsultarEmpresaPorCódigo(CódigoDaEmpresa)
         EncheCombo(txtLinha, "select * from linha", "Linha_descricao", "linha_codigo")
         EncheCombo(txtSetor, "select * from setor", "setor_descricao", "setor_codigo")
         EncheCombo(txtMarca, "select * from marca", "marca", "código")

@@ -153,6 +153,7 @@ Partial Public Class AlteracaoProdutos
                 FileName = App_Path() & "arquivos\" & "Planilha_Produtos_" & Replace(Today, "/", "") & ".xlsx"
                 Try
 
+                    IO.Directory.CreateDirectory(App_Path() & "arquivos")
                     objWk.saveas(FileName)
 
                     objWk.close()
