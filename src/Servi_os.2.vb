@@ -10,6 +10,7 @@ Partial Public Class FrmServiços
         Next
         ComboClassificar.Items.Clear()
         ComboClassificar.Items.AddRange(New Object() {"Produto", "Descrição do Produto", "Serviço"})
+        Arquivo = App_Path() & "Serviços"
         MostraGrid()
     End Sub
 

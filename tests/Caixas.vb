@@ -9,6 +9,7 @@ Friend Class Caixas
     Implements IDisposable
     Public ReadOnly Textos As New List(Of String)
     Public Resposta As DialogResult
+    Public Arquivo As String ' what an open-file dialog is answered with
     Private WithEvents Relogio As New Timer With {.Interval = 50}
 
     Sub New(Optional resposta As DialogResult = DialogResult.Yes)
@@ -20,6 +21,11 @@ Friend Class Caixas
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
             Textos.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             f.DialogResult = Resposta
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "DialogForm").ToList
+            Dim d = f.GetType.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+            CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), ComboBox).Text = Arquivo
+            CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), Button).PerformClick()
         Next
     End Sub
 
