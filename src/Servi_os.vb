@@ -270,8 +270,10 @@ Public Class FrmServiços
         MostraGrid()
         Me.DataGridView1.ClearSelection()
         ' Reselects the row index from the last double-click after the grid is reloaded.
-        Me.DataGridView1.Rows(linha).Selected = True
-        Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(linha).Cells(0)
+        If linha < Me.DataGridView1.Rows.Count Then
+            Me.DataGridView1.Rows(linha).Selected = True
+            Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(linha).Cells(0)
+        End If
 
     End Sub
 

@@ -79,12 +79,19 @@ Public Class ServicosTests
     <Fact>
     Public Sub AtualizaPrecosDasLinhasSelecionadas()
         Dim f = Abrir()
-        f.CheckAlterarTodos.Checked = True
-        f.TxtPreço1.Text = "1" : f.TxtPreço2.Text = "2" : f.TxtPreço3.Text = "3,5"
-        f.Button1.PerformClick()
-        Assert.Equal("1;2;3,5", Precos("00001", "Entrega"))
-        Assert.Equal("1;2;3,5", Precos("00001", "Instalação"))
+        f.ComboClassificar.SelectedItem = "Serviço"
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(0)
+        Evento(f, "DataGridView1_CellDoubleClick", New DataGridViewCellEventArgs(0, 1))
+        Assert.Equal("120,00 Instalação", f.TxtPreço1.Text & " " & f.TxtFiltroServiço.Text)
+        f.TxtPreço1.Text = "1" : f.TxtPreço3.Text = "3,5"
+        f.ComboBoxServiços.Text = "Garantia"
+        Using c As New Caixas(DialogResult.No)
+            f.Button1.PerformClick() ' the grid, filtered by the row's service, has one row now
+        End Using
+        Assert.Equal("1;110;3,5", Precos("00001", "Instalação"))
+        Assert.Equal("50;45;40", Precos("00001", "Entrega"))
         Assert.Equal("80;75;70", Precos("00002", "Instalação"))
+        Assert.Equal(3, Ler(Banco, "select * from servicos").Rows.Count)
     End Sub
 
     <Fact>
