@@ -119,6 +119,7 @@ Public Class ServicosTests
         End Using
         Assert.Equal({"Instalação"}, Coluna(f, 2))
         Assert.Equal(2, Ler(Banco, "select * from servicos").Rows.Count)
+        Assert.EndsWith(If(sql, " delete  from", " delete * from") & " servicos where codpro=? and servico =?", File.ReadAllLines(App_Path() & "LOGProdutos.dat").Last)
     End Sub
 
     <Fact>
@@ -149,11 +150,15 @@ Public Class ServicosTests
     <Fact>
     Public Sub NomesDosServicosEFechar()
         Dim f = Abrir()
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of FrmTiposServiços).ToList.ForEach(Sub(x) x.Close())
+        Dim t As New Timer With {.Interval = 100}, aberta As String = Nothing
+        AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of FrmTiposServiços).ToList.ForEach(Sub(x)
+                                                                                                     aberta = x.Text
+                                                                                                     x.Close()
+                                                                                                 End Sub)
         t.Start()
         f.Button6.PerformClick()
         t.Dispose()
+        Assert.Equal("Cadastro de Serviços", aberta)
         f.Button2.PerformClick()
         Assert.Empty(Application.OpenForms.OfType(Of FrmServiços))
     End Sub
