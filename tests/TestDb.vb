@@ -35,7 +35,6 @@ Friend Module TestDb
     Function NovaLoja(Optional sql As Boolean = False) As String
         TipoBcoDados = ""
         ArquivoIni = App_Path() & "estoque.ini"
-        TipoBcoDados = ""
         File.WriteAllLines(ArquivoIni, {"[Sistema]", "DecimalValor=2", "[Produtos]", "ValidadeIBPT=31/12/2099", "ListarEstoqueMinimo=N"})
         Dim pasta = Directory.CreateDirectory(App_Path() & "sqlserver").FullName
         CriarBanco(Path.Combine(pasta, "ImpostoIBPT.db"), "ImpostoIBPT")
