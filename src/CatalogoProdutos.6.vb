@@ -317,7 +317,7 @@ Partial Public Class CatalogoProdutos
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
 
         ' ShowDialog blocks until the form closes, so the reference is cleared only after the user
         ' is done.
@@ -327,20 +327,20 @@ Partial Public Class CatalogoProdutos
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         Dim s As New setores
         s.ShowDialog()
         s = Nothing
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
         Dim s As New marca
         s.ShowDialog()
         s = Nothing
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         Dim s As New locais
         s.ShowDialog()
         s = Nothing

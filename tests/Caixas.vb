@@ -9,6 +9,8 @@ Friend Class Caixas
     Implements IDisposable
     Public ReadOnly Textos As New List(Of String)
     Public Resposta As DialogResult
+    ''' <summary>Answers taken in turn before Resposta.</summary>
+    Public ReadOnly Respostas As New Queue(Of DialogResult)
     Private WithEvents Relogio As New Timer With {.Interval = 50}
 
     Sub New(Optional resposta As DialogResult = DialogResult.Yes)
@@ -17,10 +19,12 @@ Friend Class Caixas
     End Sub
 
     Private Sub Relogio_Tick(sender As Object, e As EventArgs) Handles Relogio.Tick
-        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm" AndAlso x.DialogResult = DialogResult.None).ToList
             Textos.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-            f.DialogResult = Resposta
+            f.DialogResult = If(Respostas.Count > 0, Respostas.Dequeue, Resposta)
         Next
+        ' A file dialog (OpenFileDialog) is accepted with the FileName the test set, as Enter does.
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "DialogForm" AndAlso x.Visible).ToList : f.AcceptButton.PerformClick() : Next
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose

@@ -1,0 +1,127 @@
+Imports System.Reflection
+Imports Produtos
+
+Public Class CatalogoJanelasTests
+    ''' <summary>The main window as the program opens it: the default instance (FrmEtiquetas reads it), Load answered.</summary>
+    Private Shared Function Catalogo(Optional respostas As DialogResult() = Nothing) As CatalogoProdutos
+        TipoBcoDados = "" ' the module's global, set once per run by the program
+        Produtos.My.MyProject.Forms.CatalogoProdutos = Nothing
+        Dim f = Produtos.My.MyProject.Forms.CatalogoProdutos
+        Using c As New Caixas
+            For Each r In If(respostas, {}) : c.Respostas.Enqueue(r) : Next
+            f.Show()
+        End Using
+        Return f
+    End Function
+
+    ''' <summary>Raises an event of a control through its On… method, as the control does.</summary>
+    Private Shared Sub Levantar(c As Object, metodo As String, e As EventArgs)
+        Try
+            c.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    Private Shared Sub Barra(f As CatalogoProdutos, b As ToolBarButton)
+        Levantar(f.ToolBar1, "OnButtonClick", New ToolBarButtonClickEventArgs(b))
+    End Sub
+
+    ''' <summary>Runs acao and returns the first window of type T it opened; a modal one is closed.</summary>
+    Private Shared Function Aberta(Of T As Form)(acao As Action) As T
+        Dim janela As T = Nothing
+        Using r As New Timer With {.Interval = 50}
+            AddHandler r.Tick, Sub()
+                                   If janela Is Nothing Then janela = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                   If janela IsNot Nothing AndAlso janela.Modal Then janela.DialogResult = DialogResult.Cancel
+                               End Sub
+            r.Start()
+            acao()
+        End Using
+        Return If(janela, Application.OpenForms.OfType(Of T).FirstOrDefault)
+    End Function
+
+    Private Shared Function Csvs() As String()
+        Return Directory.GetFiles(App_Path(), "EstoqueMinimo-*.csv")
+    End Function
+
+    <Fact>
+    Public Sub EstoqueMinimoPelaBarraListaOsAbaixoDoMinimo()
+        For Each sql In {False, True}
+            Dim banco = NovaLoja(sql)
+            Ler(banco, "insert into produtos (estoque_codigo, estoque_descrição, Estoque_Anterior, Entradas, Saídas, estoque_minimo, estoque_ativo) values " &
+                "('00001', 'Caneta', 10, 0, 8, 5, 1), ('00002', 'Lápis', 6, 0, 0, 5, 1), ('00003', 'Borracha', 0, 0, 0, 3, 0), ('00004', 'Cola', 0, 0, 0, 0, 1)")
+            For Each a In Csvs() : File.Delete(a) : Next
+            Dim f = Catalogo()
+            Using c As New Caixas(DialogResult.Yes)
+                Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Barra(f, f.EstoqueMinimo)) ' Process.Start of the CSV, under Mono
+                Dim linhas = File.ReadAllLines(Csvs().Single)
+                Assert.Equal({"00001;Caneta;5;2"}, linhas.Skip(1))
+                Assert.StartsWith("Codigo;Produtos com estoque minimo: ", linhas(0))
+                Assert.Equal("S", Fu_le_Meuini("Produtos", "ListarEstoqueMinimo", 3))
+                Ler(banco, "update produtos set Saídas = 0")
+                File.Delete(Csvs().Single)
+                Barra(f, f.EstoqueMinimo)
+                Assert.Empty(Csvs())
+                Assert.Equal({"Deseja visualizar o estoque mínimo na abertura da tela?", "Operação concluída.", "Operação concluída.", "Registro não encontrado."}, c.Textos)
+            End Using
+            f.Hide()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub InicioPerguntaAoMasterEGravaQueNaoQuerMais()
+        Dim banco = NovaLoja()
+        EscreveIni("Produtos", "ListarEstoqueMinimo", "S")
+        Ler(banco, "insert into produtos (estoque_codigo, estoque_descrição, Estoque_Anterior, Entradas, Saídas, estoque_minimo, estoque_ativo) values ('00001', 'Caneta', 1, 0, 0, 5, 1)")
+        Ler(banco, "insert into usuario values (5, 'MASTER', 'x')")
+        Ler(banco, "insert into permissao values (5, 13, 1, 1, 1)")
+        SaveSetting("Garmevio", "Usuário", "CódigoDoUsuário", "5")
+        Dim f = Catalogo({DialogResult.Cancel, DialogResult.Yes})
+        SaveSetting("Garmevio", "Usuário", "CódigoDoUsuário", "999")
+        Assert.Equal("N", Fu_le_Meuini("Produtos", "ListarEstoqueMinimo", 3))
+        f.Hide()
+    End Sub
+
+    Private Shared Function ComProduto() As CatalogoProdutos
+        Dim banco = NovaLoja()
+        Ler(banco, "insert into produtos (estoque_codigo, estoque_descrição, estoque_CodBarras, estoque_tabela, estoque_avista, estoque_custoMédio, SitTributária, NCM, tributo, tributoST, estoque_unidade) values ('00001', 'Caneta', '7891234567895', 2.5, 3, 2, '000', '96081000', 4.2, 6.2, 'UN')")
+        Dim f = Catalogo()
+        Using New Caixas
+            f.LocalizaProduto("00001", "")
+        End Using
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CopiarFazDoProdutoDaTelaUmNovoQueSalvarInclui()
+        Dim f = ComProduto()
+        Using New Caixas
+            f.Copiar.PerformClick()
+            Barra(f, f.Salvar)
+        End Using
+        Assert.Equal("00002", f.txtCodigo.Text)
+        Dim t = Ler(App_Path() & "loja.mdb", "select estoque_codigo, estoque_descrição, estoque_CodBarras from produtos order by estoque_codigo")
+        Assert.Equal({"00001;Caneta;7891234567895", "00002;Caneta;7891234567895"}, t.Rows.Cast(Of DataRow).Select(Function(r) String.Join(";", r.ItemArray)))
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub LocalizarImagemPoeOArquivoDeFigurasNaTela()
+        Dim f = ComProduto()
+        Directory.CreateDirectory(App_Path() & "figuras")
+        For Each b In {f.LocalizarFigura, f.Button8, f.Button9}
+            f.txtFigura.Text = ""
+            f.OpenFileDialog1.FileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "figuras", b.Name & ".png")
+            Call New Drawing.Bitmap(4, 4).Save(f.OpenFileDialog1.FileName)
+            f.TabControl1.SelectedTab = f.Cadastro
+            Using New Caixas
+                b.PerformClick()
+            End Using
+            Assert.Equal(b.Name & ".png", f.txtFigura.Text)
+            Assert.Equal(f.OpenFileDialog1.FileName, f.PictureBox1.ImageLocation)
+            Assert.Equal(4, f.PictureBox1.Image.Width)
+        Next
+        f.Hide()
+    End Sub
+End Class
