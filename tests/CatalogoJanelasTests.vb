@@ -124,4 +124,49 @@ Public Class CatalogoJanelasTests
         Next
         f.Hide()
     End Sub
+
+    <Fact>
+    Public Sub JanelasAbremComOProdutoDaTela()
+        Dim f = ComProduto()
+        Using New Caixas
+            Dim et = Aberta(Of FrmEtiquetas)(Sub() Barra(f, f.Etiquetas))
+            Assert.Equal({"Caneta", "00001", "2,50", "7891234567895"}, {"descricao", "codigo", "preco", "CodBarras"}.Select(Function(n) CStr(GetType(FrmEtiquetas).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(et))))
+            et.Close()
+            Dim tr = Aberta(Of FrmTransferirEstoque)(Sub() Barra(f, f.Transferencia))
+            Assert.Equal({"00001", "Caneta"}, {tr.txtcodpro.Text, tr.txtdescrição.Text})
+            Dim sv = Aberta(Of FrmServiços)(Sub() Barra(f, f.Serviços))
+            Assert.Equal({"00001", "Caneta"}, {sv.TxtCodpro.Text, sv.TxtProduto.Text})
+            sv.Close()
+            Assert.NotNull(Aberta(Of frmsenha)(Sub() Barra(f, f.Configurações)))
+            f.TabControl1.SelectedTab = f.Impostos
+            Assert.NotNull(Aberta(Of linhas)(AddressOf f.Button1.PerformClick))
+            Assert.NotNull(Aberta(Of setores)(AddressOf f.Button2.PerformClick))
+            Assert.NotNull(Aberta(Of marca)(AddressOf f.Button3.PerformClick))
+            Assert.NotNull(Aberta(Of locais)(AddressOf f.Button4.PerformClick))
+            Aberta(Of AlteracaoProdutos)(AddressOf f.btAtualizacoes.PerformClick).Close()
+        End Using
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub EnterAndaMargensSeguemPreçosETotaisDosPedidos()
+        Dim f = ComProduto()
+        EscreveIni("produtos", "CalculaMargem", "S")
+        f.txtAVista.Text = "4"
+        Assert.Equal("100,00", f.txtMargemAVista.Text)
+        f.txtCustoMedio.Text = "1"
+        Assert.Equal({"300,00", "150,00"}, {f.txtMargemAVista.Text, f.txtMargemTabela.Text})
+        EscreveIni("produtos", "CalculaMargem", "N")
+        f.txtAVista.Text = "8"
+        Assert.Equal("300,00", f.txtMargemAVista.Text)
+        f.txtReferencia.Select()
+        Assert.Same(f.txtReferencia, f.ActiveControl)
+        Levantar(f.txtReferencia, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.NotSame(f.txtReferencia, f.ActiveControl)
+        Ler(App_Path() & "loja.mdb", "insert into pedidos (codpro, qte, situação) values ('00001', 3, 'Aberto'), ('00001', 2, 'Galpão')")
+        Levantar(f.Button5, "OnClick", EventArgs.Empty)
+        Levantar(f.Button6, "OnClick", EventArgs.Empty)
+        Assert.Equal({"3", "2"}, {f.txtPedidos.Text, f.txtGalpão.Text})
+        f.Hide()
+    End Sub
 End Class
