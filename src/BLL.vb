@@ -6,9 +6,19 @@ Namespace BLL
     End Class
 
     Public Class Empresa
+        ''' <summary>Empresa.mdb beside the program, the list of companies, as MudaEmpresa opens it.</summary>
+        Public Shared Function ConexaoEmpresas() As String
+            Return "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & App_Path() & "Empresa.mdb;User Id=admin;Password=;"
+        End Function
+
+        ''' <summary>The connection to a company's own database, built as AbreBancoDados builds it.</summary>
+        Public Shared Function ConexaoDoBanco(ByVal e As Model.Empresa) As String
+            If e.TipoBcoDados = "SQL" Then Return "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=" & e.Usuario & ";Password=" & CripSenha(e.Senha) & ";Initial Catalog=" & e.NomeDoBanco & ";Data Source=" & e.Servidor
+            Return "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & e.BancoDeDados
+        End Function
+
         Public Function ConsultarEmpresaPorCódigo(ByVal Codigo As Object) As Model.Empresa
-            Dim cn As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & App_Path() & "Empresa.mdb;User Id=admin;Password=;"
-            Return Registro.Ler(Of Model.Empresa)(cn, "select * from empresa where código = ?", Codigo)
+            Return Registro.Ler(Of Model.Empresa)(ConexaoEmpresas(), "select * from empresa where código = ?", Codigo)
         End Function
     End Class
 
@@ -29,11 +39,16 @@ Namespace BLL
             da.SelectCommand.Parameters.AddWithValue("?", Valor)
             da.Fill(dt)
             If dt.Rows.Count = 0 Then Return Nothing
+            Return Preencher(Of T)(dt.Rows(0))
+        End Function
+
+        ''' <summary>One row as an object, column by property of the same name.</summary>
+        Friend Shared Function Preencher(Of T As New)(ByVal Linha As DataRow) As T
             Dim obj As New T
-            For Each c As DataColumn In dt.Columns
+            For Each c As DataColumn In Linha.Table.Columns
                 Dim p = GetType(T).GetProperty(c.ColumnName, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
                 If p Is Nothing Then Continue For
-                Dim v = dt.Rows(0)(c)
+                Dim v = Linha(c)
                 If p.PropertyType Is GetType(Object) Then
                     p.SetValue(obj, v, Nothing)
                 ElseIf IsDBNull(v) Then

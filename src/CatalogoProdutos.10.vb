@@ -178,15 +178,11 @@ Partial Public Class CatalogoProdutos
     ''' <summary>Roda o SQL de alteração em lote no banco de cada empresa de Empresa.mdb; Registros soma as linhas alteradas.</summary>
     Public Sub AtualizarFilial_Lote(ByVal ComandoSql As String)
         Dim Lista As New DataTable
-        Dim daEmpresas As New OleDb.OleDbDataAdapter("select * from empresa", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & App_Path() & "Empresa.mdb;User Id=admin;Password=;"))
+        Dim daEmpresas As New OleDb.OleDbDataAdapter("select * from empresa", New OleDb.OleDbConnection(BLL.Empresa.ConexaoEmpresas()))
         daEmpresas.Fill(Lista)
         Registros = 0
         For Each e As DataRow In Lista.Rows
-            If e("TipoBcoDados").ToString = "SQL" Then
-                Conexao = New OleDb.OleDbConnection("Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=" & e("Usuario").ToString & ";Password=" & CripSenha(e("Senha").ToString) & ";Initial Catalog=" & e("NomeDoBanco").ToString & ";Data Source=" & e("Servidor").ToString)
-            Else
-                Conexao = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & e("BancoDeDados").ToString)
-            End If
+            Conexao = New OleDb.OleDbConnection(BLL.Empresa.ConexaoDoBanco(BLL.Registro.Preencher(Of Model.Empresa)(e)))
             cmd = New OleDb.OleDbCommand(ComandoSql, Conexao)
             Try
                 cmd.Connection.Open()

@@ -2,7 +2,7 @@ Public Class FrmTransferirEstoque
 
     Private Sub FrmTransferirEstoque_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dt As New DataTable
-        Dim da As New OleDb.OleDbDataAdapter("select código, empresa from empresa where código <> ? order by código", New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & App_Path() & "Empresa.mdb;User Id=admin;Password=;"))
+        Dim da As New OleDb.OleDbDataAdapter("select código, empresa from empresa where código <> ? order by código", New OleDb.OleDbConnection(BLL.Empresa.ConexaoEmpresas()))
         da.SelectCommand.Parameters.AddWithValue("?", CódigoDaEmpresa)
         da.Fill(dt)
         ComboEmpresa.DisplayMember = "empresa"
@@ -27,8 +27,7 @@ Public Class FrmTransferirEstoque
             Exit Sub
         End If
         Dim Destino = Oempresa.ConsultarEmpresaPorCódigo(ComboEmpresa.SelectedValue)
-        Dim cnDestino As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Destino.BancoDeDados
-        If Destino.TipoBcoDados = "SQL" Then cnDestino = "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=" & Destino.Usuario & ";Password=" & CripSenha(Destino.Senha) & ";Initial Catalog=" & Destino.NomeDoBanco & ";Data Source=" & Destino.Servidor
+        Dim cnDestino As String = BLL.Empresa.ConexaoDoBanco(Destino)
         Dim Qtde As Double = CDbl(txtquantidade.Text)
         Try
             If Movimentar(cnDestino, "entradas", Qtde, Produto.estoque_codigo) = 0 Then
