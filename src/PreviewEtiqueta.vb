@@ -23,6 +23,7 @@ Public Class FrmEtiquetas
     End Sub
 
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
+        PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController ' Mono's preview leaves its own
         PrintDocument1.Print()
     End Sub
 

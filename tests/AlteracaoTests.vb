@@ -142,9 +142,12 @@ Public Class AlteracaoTests
             f.CheckGerarCodBarras.Checked = False
             f.CheckVerificarCodBarras.Checked = True
             f.Button1.PerformClick()
-            Assert.Throws(Of ComponentModel.Win32Exception)(Sub() f.btProcessar.PerformClick()) ' Process.Start of a .txt, under Mono
+            Preparar()
+            f.btProcessar.PerformClick()
         End Using
         Assert.Equal(" Código de Barras do produto: 00003, Não Confere: 123" & vbCrLf, File.ReadAllText(App_Path() & "arquivos\CodBarras-Inconsistências-" & Replace(Today, "/", "-") & ".txt"))
+        Assert.Equal(" Código de Barras do produto: 00003, Não Confere: 123" & vbCrLf, File.ReadAllText(Entregues().Single)) ' the list, handed to the desktop
+        Assert.DoesNotContain("\", Entregues().Single) ' by the name the desktop finds it under
         f.Close()
     End Sub
 

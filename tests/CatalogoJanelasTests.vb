@@ -53,9 +53,11 @@ Public Class CatalogoJanelasTests
                 "('00001', 'Caneta', 10, 0, 8, 5, 1), ('00002', 'Lápis', 6, 0, 0, 5, 1), ('00003', 'Borracha', 0, 0, 0, 3, 0), ('00004', 'Cola', 0, 0, 0, 0, 1)")
             For Each a In Csvs() : File.Delete(a) : Next
             Dim f = Catalogo()
+            Preparar()
             Using c As New Caixas(DialogResult.Yes)
-                Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Barra(f, f.EstoqueMinimo)) ' Process.Start of the CSV, under Mono
+                Barra(f, f.EstoqueMinimo)
                 Dim linhas = File.ReadAllLines(Csvs().Single)
+                Assert.Equal(linhas, File.ReadAllLines(Entregues().Single)) ' the CSV, handed to the desktop
                 Assert.Equal({"00001;Caneta;5;2"}, linhas.Skip(1))
                 Assert.StartsWith("Codigo;Produtos com estoque minimo: ", linhas(0))
                 Assert.Equal("S", Fu_le_Meuini("Produtos", "ListarEstoqueMinimo", 3))
@@ -122,6 +124,28 @@ Public Class CatalogoJanelasTests
             Assert.Equal(f.OpenFileDialog1.FileName, f.PictureBox1.ImageLocation)
             Assert.Equal(4, f.PictureBox1.Image.Width)
         Next
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub EtiquetaImpressaDepoisDeVisualizar()
+        Dim f = ComProduto()
+        Dim pasta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF") ' where the PDF printer (cups-pdf) leaves a job
+        Dim Pdfs = Function() If(Directory.Exists(pasta), Directory.GetFiles(pasta, "*.pdf"), {})
+        Dim antes = Pdfs()
+        Dim et = Aberta(Of FrmEtiquetas)(Sub() Barra(f, f.Etiquetas))
+        Dim desenhada = False
+        AddHandler et.PrintDocument1.EndPrint, Sub() desenhada = True
+        Using r As New Timer With {.Interval = 50} ' the preview is closed once it has drawn the label
+            AddHandler r.Tick, Sub() If desenhada Then et.PrintPreviewDialog1.Close()
+            r.Start()
+            et.btnPreview.PerformClick()
+        End Using
+        et.btnImprimir.PerformClick()
+        Dim fim = Now.AddSeconds(30)
+        Do While Now < fim AndAlso Pdfs().Length = antes.Length : Threading.Thread.Sleep(200) : Loop
+        Assert.True(New FileInfo(Pdfs().Except(antes).Single).Length > 0)
+        et.Close()
         f.Hide()
     End Sub
 

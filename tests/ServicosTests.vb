@@ -126,12 +126,13 @@ Public Class ServicosTests
     Public Sub RelatorioEmPdf()
         Dim f = Abrir()
         File.Delete(App_Path() & "Serviços.pdf")
+        Preparar()
         Using c As New Caixas
             f.Button5.PerformClick()
-            ' Process.Start of the saved PDF throws under this Mono: the code's message.
-            Assert.StartsWith("Erro Durante Visualização", c.Textos.Single)
+            Assert.Empty(c.Textos)
         End Using
         Assert.True(New FileInfo(App_Path() & "Serviços.pdf").Length > 0)
+        Assert.Equal(File.ReadAllBytes(App_Path() & "Serviços.pdf"), File.ReadAllBytes(Entregues().Single)) ' the PDF, handed to the desktop
     End Sub
 
     <Fact>
