@@ -49,6 +49,7 @@ Partial Public Class CatalogoProdutos
     Private Sub LimparControles(ByVal Pai As Control)
         For Each c As Control In Pai.Controls
             If TypeOf c Is TextBox Or TypeOf c Is ComboBox Then c.Text = ""
+            If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = -1 ' Mono's DropDownList keeps it with Text ""
             If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = False
             If TypeOf c Is DataGridView Then CType(c, DataGridView).DataSource = Nothing
             LimparControles(c)

@@ -11,7 +11,7 @@ Partial Public Class CatalogoProdutos
         OpenFileDialog1.InitialDirectory = App_Path() & "figuras"
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             txtFigura.Text = IO.Path.GetFileName(OpenFileDialog1.FileName)
-            PictureBox1.Load(OpenFileDialog1.FileName)
+            PictureBox1.ImageLocation = OpenFileDialog1.FileName
         End If
     End Sub
 

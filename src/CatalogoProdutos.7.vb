@@ -25,6 +25,7 @@ Partial Public Class CatalogoProdutos
     ''' </summary>
     Private Sub CamposText()
 
+        For Each Lista In {txtUnidade, txtECF, ComboCCusto} : Lista.SelectedIndex = -1 : Next ' lists the product may leave blank
         txtCodigo.Text = Produtos.estoque_codigo
         txtDescricao.Text = Produtos.estoque_descrição
         txtReferencia.Text = Produtos.estoque_referência

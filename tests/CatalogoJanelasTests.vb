@@ -108,21 +108,25 @@ Public Class CatalogoJanelasTests
         f.Hide()
     End Sub
 
+    ''' <summary>The picture box's image once it has loaded ImageLocation, which it does in the background.</summary>
+    Private Shared Function Figura(f As CatalogoProdutos) As Drawing.Image
+        Dim fim = Now.AddSeconds(5)
+        Do While f.PictureBox1.Image Is f.PictureBox1.InitialImage AndAlso Now < fim : Application.DoEvents() : Loop
+        Return f.PictureBox1.Image
+    End Function
+
     <Fact>
-    Public Sub LocalizarImagemPoeOArquivoDeFigurasNaTela()
+    Public Sub LocalizarImagemMostraAFiguraEscolhidaEmFiguras()
         Dim f = ComProduto()
-        Directory.CreateDirectory(App_Path() & "figuras")
+        Dim figuras = Directory.CreateDirectory(App_Path() & "figuras").FullName
         For Each b In {f.LocalizarFigura, f.Button8, f.Button9}
-            f.txtFigura.Text = ""
-            f.OpenFileDialog1.FileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "figuras", b.Name & ".png")
-            Call New Drawing.Bitmap(4, 4).Save(f.OpenFileDialog1.FileName)
+            Call New Drawing.Bitmap(4, 4).Save(Path.Combine(figuras, b.Name & ".png"))
             f.TabControl1.SelectedTab = f.Cadastro
-            Using New Caixas
+            Using New Caixas With {.Arquivo = b.Name & ".png"} ' chosen in the folder the dialog opens
                 b.PerformClick()
             End Using
             Assert.Equal(b.Name & ".png", f.txtFigura.Text)
-            Assert.Equal(f.OpenFileDialog1.FileName, f.PictureBox1.ImageLocation)
-            Assert.Equal(4, f.PictureBox1.Image.Width)
+            Assert.Equal(4, Figura(f).Width)
         Next
         f.Hide()
     End Sub

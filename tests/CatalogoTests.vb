@@ -57,6 +57,28 @@ Public Class CatalogoTests
     End Sub
 
     <Fact>
+    Public Sub ListasNaoGuardamOValorDoProdutoAnterior()
+        Dim banco = Loja()
+        Ler(banco, "insert into [centro de custo] values (1, 'Vendas')")
+        Ler(banco, "insert into icms values (1, '18%')")
+        Ler(banco, "update produtos set CentroCusto = 'Vendas', cfop = '18%' where estoque_codigo = '00001'")
+        Ler(banco, "update produtos set estoque_unidade = 'CX' where estoque_codigo = '00003'")
+        Dim f = InicioTests.AbrirCatalogo()
+        Using New Caixas
+            f.LocalizaProduto("00001", "")
+            Assert.Equal({"UN", "18%", "Vendas"}, {f.txtUnidade.Text, f.txtECF.Text, f.ComboCCusto.Text})
+            f.LocalizaProduto("00003", "")
+            Assert.Equal({"", "", ""}, {f.txtUnidade.Text, f.txtECF.Text, f.ComboCCusto.Text})
+            Clicar(f, f.Salvar)
+            Assert.Equal("", Ler(banco, "select ifnull(CentroCusto, '') from produtos where estoque_codigo = '00003'").Rows(0)(0))
+            f.LocalizaProduto("00001", "")
+            Tecla(f, Keys.F2)
+        End Using
+        Assert.Equal({"", "", "", ""}, {f.txtUnidade.Text, f.txtECF.Text, f.ComboCCusto.Text, f.ComboTipoValidade.Text})
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub AchaPeloCodigoDigitadoEPelasDuasPesquisas()
         Loja()
         Dim f = InicioTests.AbrirCatalogo()
