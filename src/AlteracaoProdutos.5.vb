@@ -3,7 +3,7 @@ Imports Microsoft.Office.Interop
 Partial Public Class AlteracaoProdutos
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click, Button4.Click
         If DataGridView1.DataSource Is Nothing Then
             MsgBox("Selecionar filtro", MsgBoxStyle.Critical)
             Exit Sub

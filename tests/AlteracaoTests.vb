@@ -200,18 +200,20 @@ Public Class AlteracaoTests
     End Sub
 
     <Fact>
-    Public Sub ExportarFiltradosParaPlanilha()
-        NovaLoja()
-        Dim f = New AlteracaoProdutos
-        f.Show()
+    Public Sub ExportarFiltradosParaPlanilhaEAbrirNaTelaDeImportacao()
+        Dim f = Filtrada()
         Using c As New Caixas
-            f.Button3.PerformClick()
-            f = Filtrada()
-            f.Button3.PerformClick()
+            f.Button4.PerformClick() ' Exportar Filtro Estoque, as Exportar Filtro Excel
             f.Button5.PerformClick()
-            Dim arquivo = Application.OpenForms.OfType(Of FrmImportarCSV).Single.txtCaminhoArquivoExcel.Text
-            Assert.Equal({"Selecionar filtro", "Confirma exportar os produtos filtrados?", "Arquivo criado em " & arquivo & " 3 Registros."}, c.Textos)
-            Assert.True(File.Exists(arquivo))
+            Dim importar = Application.OpenForms.OfType(Of FrmImportarCSV).Single
+            Dim arquivo = importar.txtCaminhoArquivoExcel.Text
+            Preparar()
+            importar.btAbrir.PerformClick()
+            Assert.Equal(File.ReadAllBytes(arquivo), File.ReadAllBytes(Entregues().Single)) ' the workbook, handed to the desktop
+            importar.Close()
+            f.Button2.PerformClick()
+            f.Button3.PerformClick()
+            Assert.Equal({"Confirma exportar os produtos filtrados?", "Arquivo criado em " & arquivo & " 3 Registros.", "Selecionar filtro"}, c.Textos)
         End Using
         f.Close()
     End Sub
