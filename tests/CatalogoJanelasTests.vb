@@ -138,14 +138,14 @@ Public Class CatalogoJanelasTests
         Dim Pdfs = Function() If(Directory.Exists(pasta), Directory.GetFiles(pasta, "*.pdf"), {})
         Dim antes = Pdfs()
         Dim et = Aberta(Of FrmEtiquetas)(Sub() Barra(f, f.Etiquetas))
-        Dim desenhada = False
+        Dim desenhada = False, limite = Now.AddSeconds(10)
         AddHandler et.PrintDocument1.EndPrint, Sub() desenhada = True
-        Using r As New Timer With {.Interval = 50} ' the preview is closed once it has drawn the label
-            AddHandler r.Tick, Sub() If desenhada Then et.PrintPreviewDialog1.Close()
+        Using r As New Timer With {.Interval = 50}, c As New Caixas ' the preview is closed once it has drawn the label
+            AddHandler r.Tick, Sub() If desenhada OrElse Now > limite Then et.PrintPreviewDialog1.Close()
             r.Start()
             et.btnPreview.PerformClick()
+            et.btnImprimir.PerformClick()
         End Using
-        et.btnImprimir.PerformClick()
         Dim fim = Now.AddSeconds(30)
         Do While Now < fim AndAlso Pdfs().Length = antes.Length : Threading.Thread.Sleep(200) : Loop
         Assert.True(New FileInfo(Pdfs().Except(antes).Single).Length > 0)
