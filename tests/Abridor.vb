@@ -13,10 +13,10 @@ Friend Module Abridor
         File.Delete(Registro)
     End Sub
 
-    ''' <summary>What the opener was handed since Preparar, once it holds n entries (waits up to 10 s).</summary>
-    Function Entregues(Optional n As Integer = 1) As String()
+    ''' <summary>What the opener was handed since Preparar, once it holds anything (waits up to 10 s).</summary>
+    Function Entregues() As String()
         Dim fim = Now.AddSeconds(10)
-        Do While Now < fim AndAlso If(File.Exists(Registro), File.ReadAllLines(Registro).Length, 0) < n
+        Do While Now < fim AndAlso If(File.Exists(Registro), File.ReadAllLines(Registro).Length, 0) = 0
             Threading.Thread.Sleep(50)
         Loop
         Return If(File.Exists(Registro), File.ReadAllLines(Registro), {})
