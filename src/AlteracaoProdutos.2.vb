@@ -66,6 +66,12 @@ Partial Public Class AlteracaoProdutos
         txtMargemPromoção.Text = ""
         CheckCBenef.Checked = False
         txtCBenef.Text = ""
+        chkIBSCBS_CST.Checked = False
+        chkIBSCBS_cClassTrib.Checked = False
+        ChkIBSAliquota.Checked = False
+        chkCBSAliquota.Checked = False
+        txtIBSAliquota.Text = ""
+        txtCBSAliquota.Text = ""
         ' Returns the cursor to the first range field for the next batch.
         txtCodigo1.Focus()
     End Sub

@@ -13,6 +13,7 @@ Partial Public Class AlteracaoProdutos
         Dim X As Integer
 
         ws_opção = ""
+        Valores.Clear()
 
         'esta opçao zera estoque do filtro
         If CheckZerarEstoque.Checked Then
@@ -37,7 +38,7 @@ Partial Public Class AlteracaoProdutos
             ws_opção = ws_opção & " estoque_anterior='0', saídas='0',entradas='0' "
 
             'log zerar estoque
-            MeuLog.log(String.Format(Now & " - Zerar estoque selecionado - " & Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - " & Empresas.NomeDaEmpresa), PastaSistema & "LOGProdutos.dat")
+            MeuLog.log(String.Format(Now & " - Zerar estoque selecionado - " & Trim(NomeDoUsuário).PadRight(20) & " - " & Empresas.NomeDaEmpresa), PastaSistema & "LOGProdutos.dat")
         End If 'zerar estoque 
 
         If PermissãoParaAlterar = False Then
@@ -54,42 +55,42 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cest='" + Trim(txtCest.Text.Trim) + "'"
+            ws_opção = ws_opção & " cest=" + Parametro(Trim(txtCest.Text.Trim))
         End If
 
         If CheckCSTPIS.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cstpis='" + Trim(txtCSTPIS.Text.Trim) + "'"
+            ws_opção = ws_opção & " cstpis=" + Parametro(Trim(txtCSTPIS.Text.Trim))
         End If
 
         If CheckCSTCOFINS.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cstcofins='" + Trim(txtCSTCOFINS.Text.Trim) + "'"
+            ws_opção = ws_opção & " cstcofins=" + Parametro(Trim(txtCSTCOFINS.Text.Trim))
         End If
 
         If CheckCSTIPI.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " sittribipi='" + Trim(txtCSTIPI.Text.Trim) + "'"
+            ws_opção = ws_opção & " sittribipi=" + Parametro(Trim(txtCSTIPI.Text.Trim))
         End If
 
         If CheckEstoqueMinimo.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " estoque_minimo='" & Trim(txtEstoqueMinimo.Text) & "'"
+            ws_opção = ws_opção & " estoque_minimo=" & Parametro(Trim(txtEstoqueMinimo.Text))
         End If
 
         If CheckICMS.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " estoque_icms='" & Trim(txtICMS.Text) & "'"
+            ws_opção = ws_opção & " estoque_icms=" & Parametro(Trim(txtICMS.Text))
         End If
 
         If CheckClassFiscal.Checked Then
@@ -105,7 +106,7 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " estoque_unidade='" & txtUnidade.Text & "'"
+            ws_opção = ws_opção & " estoque_unidade=" & Parametro(txtUnidade.Text)
         End If
 
         If CheckMoeda.Checked Then
@@ -120,35 +121,35 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " sittributária='" & Trim(txtSitTrib.Text) & "'"
+            ws_opção = ws_opção & " sittributária=" & Parametro(Trim(txtSitTrib.Text))
         End If
 
         If CheckIVA.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " SubstMargem='" & Trim(txtIVA.Text) & "'"
+            ws_opção = ws_opção & " SubstMargem=" & Parametro(Trim(txtIVA.Text))
         End If
 
         If CheckCodSitTrib.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " codsubsttributária='" & Trim(txtCodSitTrib.Text) & "'"
+            ws_opção = ws_opção & " codsubsttributária=" & Parametro(Trim(txtCodSitTrib.Text))
         End If
 
         If CheckClassFiscalNfe.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " NCM='" & Trim(txtClassFiscalNfe.Text) & "'"
+            ws_opção = ws_opção & " NCM=" & Parametro(Trim(txtClassFiscalNfe.Text))
         End If
 
         If ChkEcfAliquota.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cfop='" & Trim(TxtEcfAliquota.Text) & "'"
+            ws_opção = ws_opção & " cfop=" & Parametro(Trim(TxtEcfAliquota.Text))
         End If
 
         If CheckLinha.Checked Then
@@ -242,9 +243,9 @@ Partial Public Class AlteracaoProdutos
                 ws_opção = ws_opção & ","
             End If
             If TipoBcoDados = "SQL" Then
-                ws_opção = ws_opção & " estoque_pesoliq='" & Trim(txtPeso.Text.Replace(",", ".")) & "'"
+                ws_opção = ws_opção & " estoque_pesoliq=" & Parametro(Trim(txtPeso.Text.Replace(",", ".")))
             Else
-                ws_opção = ws_opção & " estoque_pesoliq='" & Trim(txtPeso.Text) & "'"
+                ws_opção = ws_opção & " estoque_pesoliq=" & Parametro(Trim(txtPeso.Text))
             End If
         End If
 
@@ -257,13 +258,13 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_customédio='" & Trim(txtCustoMedio.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " estoque_customédio=" & Parametro(Trim(txtCustoMedio.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " estoque_customédio='" & Trim(txtCustoMedio.Text) & "'"
+                    ws_opção = ws_opção & " estoque_customédio=" & Parametro(Trim(txtCustoMedio.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_customédio=estoque_customédio + (estoque_customédio * '" & txtCustoMedio.Text.Replace(",", ".") & "') / 100 "
+                    ws_opção = ws_opção & " estoque_customédio=estoque_customédio + (estoque_customédio * " & Parametro(txtCustoMedio.Text.Replace(",", ".")) & ") / 100 "
                 Else
                     ws_opção = ws_opção & " estoque_customédio=estoque_customédio + (estoque_customédio * '" & txtCustoMedio.Text / 100 & "')"
                 End If
@@ -279,13 +280,13 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_avista='" & Trim(txtPrecoAVista.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " estoque_avista=" & Parametro(Trim(txtPrecoAVista.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " estoque_avista='" & Trim(txtPrecoAVista.Text) & "'"
+                    ws_opção = ws_opção & " estoque_avista=" & Parametro(Trim(txtPrecoAVista.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_avista=estoque_avista + (estoque_avista * '" & Trim(txtPrecoAVista.Text.Replace(",", ".")) & "') / 100 "
+                    ws_opção = ws_opção & " estoque_avista=estoque_avista + (estoque_avista * " & Parametro(Trim(txtPrecoAVista.Text.Replace(",", "."))) & ") / 100 "
                 Else
                     ws_opção = ws_opção & " estoque_avista=estoque_avista + (estoque_avista * '" & txtPrecoAVista.Text / 100 & "')"
                 End If
@@ -301,13 +302,13 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_promocao='" & Trim(txtPrecoPromocao.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " estoque_promocao=" & Parametro(Trim(txtPrecoPromocao.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " estoque_promocao='" & Trim(txtPrecoPromocao.Text) & "'"
+                    ws_opção = ws_opção & " estoque_promocao=" & Parametro(Trim(txtPrecoPromocao.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_promocao=estoque_promocao + (estoque_promocao * '" & Trim(txtPrecoPromocao.Text.Replace(",", ".")) & "') / 100 "
+                    ws_opção = ws_opção & " estoque_promocao=estoque_promocao + (estoque_promocao * " & Parametro(Trim(txtPrecoPromocao.Text.Replace(",", "."))) & ") / 100 "
                 Else
                     ws_opção = ws_opção & " estoque_promocao=estoque_promocao + (estoque_promocao * '" & txtPrecoPromocao.Text / 100 & "')"
                 End If
@@ -323,15 +324,15 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_tabela='" & Trim(txtPrecoTabela.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " estoque_tabela=" & Parametro(Trim(txtPrecoTabela.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " estoque_tabela='" & Trim(txtPrecoTabela.Text) & "'"
+                    ws_opção = ws_opção & " estoque_tabela=" & Parametro(Trim(txtPrecoTabela.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_tabela=estoque_tabela +  ( estoque_tabela * '" & Trim(txtPrecoTabela.Text.Replace(",", ".")) & "') / 100 "
+                    ws_opção = ws_opção & " estoque_tabela=estoque_tabela +  ( estoque_tabela * " & Parametro(Trim(txtPrecoTabela.Text.Replace(",", "."))) & ") / 100 "
                 Else
-                    ws_opção = ws_opção & " estoque_tabela=estoque_tabela +  ( estoque_tabela * '" & txtPrecoTabela.Text & "') / 100 "
+                    ws_opção = ws_opção & " estoque_tabela=estoque_tabela +  ( estoque_tabela * " & Parametro(txtPrecoTabela.Text) & ") / 100 "
                 End If
             End If
         End If
@@ -345,13 +346,13 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " preçoSite='" & Trim(txtPrecoSite.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " preçoSite=" & Parametro(Trim(txtPrecoSite.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " preçosite='" & Trim(txtPrecoSite.Text) & "'"
+                    ws_opção = ws_opção & " preçosite=" & Parametro(Trim(txtPrecoSite.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " preçoSite=preçoSite + (preçoSite * '" & Trim(txtPrecoSite.Text.Replace(",", ".")) & "') / 100 "
+                    ws_opção = ws_opção & " preçoSite=preçoSite + (preçoSite * " & Parametro(Trim(txtPrecoSite.Text.Replace(",", "."))) & ") / 100 "
                 Else
                     ws_opção = ws_opção & " preçoSite=preçoSite + (preçoSite * '" & txtPrecoSite.Text / 100 & "')"
                 End If
@@ -367,13 +368,13 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_desconto='" & Trim(TxtPrecoAtacado.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " estoque_desconto=" & Parametro(Trim(TxtPrecoAtacado.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " estoque_desconto='" & Trim(TxtPrecoAtacado.Text) & "'"
+                    ws_opção = ws_opção & " estoque_desconto=" & Parametro(Trim(TxtPrecoAtacado.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_desconto=estoque_desconto + (estoque_desconto * '" & TxtPrecoAtacado.Text.Replace(",", ".") & "') / 100 "
+                    ws_opção = ws_opção & " estoque_desconto=estoque_desconto + (estoque_desconto * " & Parametro(TxtPrecoAtacado.Text.Replace(",", ".")) & ") / 100 "
                 Else
                     ws_opção = ws_opção & " estoque_desconto=estoque_desconto + (estoque_desconto * '" & TxtPrecoAtacado.Text / 100 & "')"
                 End If
@@ -389,13 +390,13 @@ Partial Public Class AlteracaoProdutos
             End If
             If CheckPorValor.Checked Then
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_ultqte='" & Trim(TxtQtdeAtacado.Text.Replace(",", ".")) & "'"
+                    ws_opção = ws_opção & " estoque_ultqte=" & Parametro(Trim(TxtQtdeAtacado.Text.Replace(",", ".")))
                 Else
-                    ws_opção = ws_opção & " estoque_ultqte='" & Trim(TxtQtdeAtacado.Text) & "'"
+                    ws_opção = ws_opção & " estoque_ultqte=" & Parametro(Trim(TxtQtdeAtacado.Text))
                 End If
             Else
                 If TipoBcoDados = "SQL" Then
-                    ws_opção = ws_opção & " estoque_ultqte=estoque_ultqte + (estoque_ultqte * '" & TxtQtdeAtacado.Text.Replace(",", ".") & "') / 100 "
+                    ws_opção = ws_opção & " estoque_ultqte=estoque_ultqte + (estoque_ultqte * " & Parametro(TxtQtdeAtacado.Text.Replace(",", ".")) & ") / 100 "
                 Else
                     ws_opção = ws_opção & " estoque_ultqte=estoque_ultqte + (estoque_ultqte * '" & TxtQtdeAtacado.Text / 100 & "')"
                 End If
@@ -406,7 +407,7 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " pacote='" & Trim(TxtPacote.Text) & "'"
+            ws_opção = ws_opção & " pacote=" & Parametro(Trim(TxtPacote.Text))
         End If
 
         If ProdutoInativo.Checked Then
@@ -429,7 +430,7 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção + " IBS_CST='" & txtIBSCBS_CST.Text & "' "
+            ws_opção = ws_opção + " IBS_CST=" & Parametro(txtIBSCBS_CST.Text) & " "
         End If
 
         If chkIBSCBS_cClassTrib.Checked Then
@@ -445,7 +446,7 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção + " IBS_cClassTrib='" & txtIBSCBS_cClassTrib.Text & "' "
+            ws_opção = ws_opção + " IBS_cClassTrib=" & Parametro(txtIBSCBS_cClassTrib.Text) & " "
         End If
 
         If TipoBcoDados = "SQL" Then
@@ -457,7 +458,7 @@ Partial Public Class AlteracaoProdutos
                 If Trim(ws_opção) <> "" Then
                     ws_opção = ws_opção & ","
                 End If
-                ws_opção = ws_opção + " IBS_aliqIBS='" & TrocaPontoVirgula(txtIBSAliquota.Text) & "' "
+                ws_opção = ws_opção + " IBS_aliqIBS=" & Parametro(TrocaPontoVirgula(txtIBSAliquota.Text)) & " "
             End If
 
             If chkCBSAliquota.Checked Then
@@ -468,7 +469,7 @@ Partial Public Class AlteracaoProdutos
                 If Trim(ws_opção) <> "" Then
                     ws_opção = ws_opção & ","
                 End If
-                ws_opção = ws_opção + " IBS_aliqCBS='" & TrocaPontoVirgula(txtCBSAliquota.Text) & "' "
+                ws_opção = ws_opção + " IBS_aliqCBS=" & Parametro(TrocaPontoVirgula(txtCBSAliquota.Text)) & " "
             End If
 
         Else
@@ -480,7 +481,7 @@ Partial Public Class AlteracaoProdutos
                 If Trim(ws_opção) <> "" Then
                     ws_opção = ws_opção & ","
                 End If
-                ws_opção = ws_opção + " IBS_aliqIBS='" & txtIBSAliquota.Text & "' "
+                ws_opção = ws_opção + " IBS_aliqIBS=" & Parametro(txtIBSAliquota.Text) & " "
             End If
 
             If chkCBSAliquota.Checked Then
@@ -491,7 +492,7 @@ Partial Public Class AlteracaoProdutos
                 If Trim(ws_opção) <> "" Then
                     ws_opção = ws_opção & ","
                 End If
-                ws_opção = ws_opção + " IBS_aliqCBS='" & txtCBSAliquota.Text & "' "
+                ws_opção = ws_opção + " IBS_aliqCBS=" & Parametro(txtCBSAliquota.Text) & " "
             End If
         End If
 
@@ -504,7 +505,7 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção + " CBenef='" & txtCBenef.Text.Trim & "' "
+            ws_opção = ws_opção + " CBenef=" & Parametro(txtCBenef.Text.Trim) & " "
         End If
 
         'gerar codigo de barras
@@ -516,7 +517,7 @@ Partial Public Class AlteracaoProdutos
             For i = 0 To DataGridView1.Rows.Count - 1
                 If DataGridView1.Rows(i).Cells(0).Value Is Nothing Then Exit For
                 If Trim(DataGridView1.Rows(i).Cells(0).Value.ToString) = "" Then Exit For
-                Codigo = "2000000" + Trim(DataGridView1.Rows(i).Cells(0).Value.ToString)
+                Codigo = "2" + Trim(DataGridView1.Rows(i).Cells(0).Value.ToString).PadLeft(11, "0"c)
 
                 Soma = Mid(Codigo, 1, 1) * 1
                 Soma = Mid(Codigo, 2, 1) * 3 + Soma
@@ -556,6 +557,7 @@ Partial Public Class AlteracaoProdutos
                     MsgBox("Erro durante atualização do código de barras do produto: " & DataGridView1.Rows(i).Cells(0).Value.ToString & " " & Err.Description)
                 End Try
             Next
+            Conexao.Close()
             MsgBox("Foram gerados " & p & " código de barras.", vbInformation)
             Exit Sub
         End If
@@ -627,7 +629,7 @@ Partial Public Class AlteracaoProdutos
                 Exit Sub
             End If
             'log excluir
-            MeuLog.log(String.Format(Now & " - excluir produtos e vendas até: " & DataUltimaVenda.Value & " - " & Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - " & Empresas.NomeDaEmpresa), PastaSistema & "LOGProdutos.dat")
+            MeuLog.log(String.Format(Now & " - excluir produtos e vendas até: " & DataUltimaVenda.Value & " - " & Trim(NomeDoUsuário).PadRight(20) & " - " & Empresas.NomeDaEmpresa), PastaSistema & "LOGProdutos.dat")
 
             'excluir produtos e vendas sem movimento
             ExcluirProdutosSemVenda()
@@ -637,10 +639,15 @@ Partial Public Class AlteracaoProdutos
             Exit Sub
         End If
 
+        If Trim(ws_opção) = "" Then
+            MsgBox("Nenhuma das opções Foram Selecionadas.", vbInformation, "Garmevio")
+            Exit Sub
+        End If
+
         If TipoBcoDados = "SQL" Then
-            MySql = " update produtos set estoque_cadastro='" & Today.ToShortDateString & "'," & ws_opção & ws_filtro
+            MySql = " update produtos set estoque_cadastro='" & ConverteDataSQL(Today) & "'," & ws_opção & ws_filtro
         Else
-            MySql = " update produtos set estoque_cadastro=#" & Today.ToShortDateString & "#," & ws_opção & ws_filtro
+            MySql = " update produtos set estoque_cadastro=#" & ConverteDataSQL(Today) & "#," & ws_opção & ws_filtro
         End If
 
         If Fu_le_Meuini("Produtos", "AtualizarLojas", 3).Trim.ToUpper = "S" Then
@@ -648,23 +655,36 @@ Partial Public Class AlteracaoProdutos
             If CheckZerarEstoque.Checked Then
                 Conexao = New OleDb.OleDbConnection(ConnectionString)
                 cmd = New OleDb.OleDbCommand(MySql, Conexao)
+                For Each v In Valores : cmd.Parameters.AddWithValue("@valor", v) : Next
                 cmd.Connection.Open()
                 Registros = cmd.ExecuteNonQuery
+                Conexao.Close()
             Else
                 'atualizar garmevio central
-                CatalogoProdutos.AtualizarFilial_Lote(MySql)
+                CatalogoProdutos.AtualizarFilial_Lote(MySql, Valores.ToArray)
             End If
         Else
             Conexao = New OleDb.OleDbConnection(ConnectionString)
             cmd = New OleDb.OleDbCommand(MySql, Conexao)
+            For Each v In Valores : cmd.Parameters.AddWithValue("@valor", v) : Next
             cmd.Connection.Open()
             Registros = cmd.ExecuteNonQuery
+            Conexao.Close()
         End If
 
         MsgBox("Operação Concluída: " & Registros & " Processados.", vbInformation, "Garmevio")
 
         'log alteraçao
-        MeuLog.log(String.Format(Now & " - Alteracao Produtos em lote - " & Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - " & Empresas.NomeDaEmpresa & " " & ws_opção & " " & ws_filtro), PastaSistema & "LOGProdutos.dat")
+        MeuLog.log(String.Format(Now & " - Alteracao Produtos em lote - " & Trim(NomeDoUsuário).PadRight(20) & " - " & Empresas.NomeDaEmpresa & " " & ws_opção & " " & ws_filtro), PastaSistema & "LOGProdutos.dat")
 
     End Sub
+
+    ''' <summary>Os valores dos ? de ws_opção, na ordem em que aparecem.</summary>
+    Private ReadOnly Valores As New List(Of Object)
+
+    ''' <summary>Guarda Valor para o próximo ? de ws_opção e devolve o "?".</summary>
+    Private Function Parametro(ByVal Valor As Object) As String
+        Valores.Add(Valor)
+        Return "?"
+    End Function
 End Class

@@ -42,11 +42,11 @@ Partial Public Class AlteracaoProdutos
         ' other OLE DB backend takes #...#.
         If CheckNaoCompram.Checked Then
             If TipoBcoDados = "SQL" Then
-                ws_filtro = ws_filtro & " and estoque_ultvenda < '" & DataUltimaVenda.Value & "' "
+                ws_filtro = ws_filtro & " and estoque_ultvenda < '" & ConverteDataSQL(DataUltimaVenda.Value) & "' "
 
 
             Else
-                ws_filtro = ws_filtro & " and estoque_ultvenda < #" & DataUltimaVenda.Value & "# "
+                ws_filtro = ws_filtro & " and estoque_ultvenda < #" & ConverteDataSQL(DataUltimaVenda.Value) & "# "
             End If
         End If
 

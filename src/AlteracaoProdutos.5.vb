@@ -159,6 +159,7 @@ Partial Public Class AlteracaoProdutos
                     objWk.close()
                 Catch ex As Exception
                     MsgBox("Erro: " & Err.Description)
+                    Exit Sub
                 End Try
 
                 ' The import screen receives this path so it can open the new workbook.
@@ -168,6 +169,8 @@ Partial Public Class AlteracaoProdutos
             End If
         Catch ex As Exception
             MsgBox("Erro: " & Err.Description)
+        Finally
+            Conexao.Close()
         End Try
         Cursor = Cursors.Default
 

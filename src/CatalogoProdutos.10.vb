@@ -177,7 +177,7 @@ Partial Public Class CatalogoProdutos
     End Function
 
     ''' <summary>Roda o SQL de alteração em lote no banco de cada empresa de Empresa.mdb; Registros soma as linhas alteradas.</summary>
-    Public Sub AtualizarFilial_Lote(ByVal ComandoSql As String)
+    Public Sub AtualizarFilial_Lote(ByVal ComandoSql As String, ByVal ParamArray Valores() As Object)
         Dim Lista As New DataTable
         Dim daEmpresas As New OleDb.OleDbDataAdapter("select * from empresa", New OleDb.OleDbConnection(BLL.Empresa.ConexaoEmpresas()))
         daEmpresas.Fill(Lista)
@@ -185,6 +185,7 @@ Partial Public Class CatalogoProdutos
         For Each e As DataRow In Lista.Rows
             Conexao = New OleDb.OleDbConnection(BLL.Empresa.ConexaoDoBanco(BLL.Registro.Preencher(Of Model.Empresa)(e)))
             cmd = New OleDb.OleDbCommand(ComandoSql, Conexao)
+            For Each v In Valores : cmd.Parameters.AddWithValue("@valor", v) : Next
             Try
                 cmd.Connection.Open()
                 Registros += cmd.ExecuteNonQuery()

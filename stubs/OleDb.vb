@@ -168,13 +168,19 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Private Function Codigo(c As String) As String
-            c = Regex.Replace(c, "#([^#]*)#", Function(m) Literal("'" & m.Groups(1).Value & "'"))
+            c = Regex.Replace(c, "#([^#]*)#", Function(m) Literal("'" & DataJet(m.Groups(1).Value) & "'"))
             c = c.Replace("/", "*1.0/")
             c = Regex.Replace(c, "\bdelete\s+\*\s+from\b", "delete from", RegexOptions.IgnoreCase)
             c = Regex.Replace(c, "\b(drop\s+index\s+\S+)\s+on\s+\S+", "$1", RegexOptions.IgnoreCase)
             c = Regex.Replace(c, "\bconvert\s*\(\s*(\w+\s*(?:\(\s*\d+\s*(?:,\s*\d+\s*)?\))?)\s*,", "convert('$1',", RegexOptions.IgnoreCase)
             ' An alias of several words, as the services grid takes a label's text: "as Preço 1,".
             Return Regex.Replace(c, "\bas\s+((?:(?!from\b)[^\s,\[\]()]+\s+)+(?!from\b)[^\s,\[\]()]+)(?=\s*,|\s+from\b)", "as [$1]", RegexOptions.IgnoreCase)
+        End Function
+
+        ' Jet reads #05/12/2026# month first, and day first only where month first is no date.
+        Private Function DataJet(d As String) As String
+            Dim data As Date
+            Return If(Date.TryParse(d, CultureInfo.InvariantCulture, DateTimeStyles.None, data), data.ToString("yyyy-MM-dd HH:mm:ss"), d)
         End Function
 
         Private Function Literal(l As String) As String

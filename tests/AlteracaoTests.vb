@@ -63,6 +63,10 @@ Public Class AlteracaoTests
         For Each sql In {False, True}
             Dim f = Filtrada(sql)
             Using c As New Caixas
+                f.btProcessar.PerformClick()
+                Assert.Equal({"Nenhuma das opções Foram Selecionadas."}, c.Textos)
+                f.CheckCBenef.Checked = True
+                f.txtCBenef.Text = "SP'00001" ' the apostrophe beside 1 on a Brazilian keyboard
                 f.CheckPrecoAVista.Checked = True
                 f.txtPrecoAVista.Text = "12,5"
                 f.CheckMargemTabela.Checked = True
@@ -80,8 +84,8 @@ Public Class AlteracaoTests
                 f.txtPrecoAVista.Text = "10"
                 f.btProcessar.PerformClick()
             End Using
-            Dim t = Ler(Banco, "select estoque_codigo, estoque_avista, estoque_tabela, cest, cstpis, estoque_linha, estoque_ativo from produtos where estoque_codigo between '00001' and '00005' order by 1")
-            Assert.Equal({"00001;6;;;;1;True", "00002;13,75;6;0100100;01;2;False", "00003;13,75;1,5;0100100;01;2;False", "00004;13,75;3;0100100;01;2;False", "00005;15;;;;1;True"},
+            Dim t = Ler(Banco, "select estoque_codigo, estoque_avista, estoque_tabela, cest, cstpis, estoque_linha, estoque_ativo, CBenef from produtos where estoque_codigo between '00001' and '00005' order by 1")
+            Assert.Equal({"00001;6;;;;1;True;", "00002;13,75;6;0100100;01;2;False;SP'00001", "00003;13,75;1,5;0100100;01;2;False;SP'00001", "00004;13,75;3;0100100;01;2;False;SP'00001", "00005;15;;;;1;True;"},
                          t.Rows.Cast(Of DataRow).Select(Function(r) String.Join(";", r.ItemArray)))
             f.Close()
         Next
@@ -105,8 +109,17 @@ Public Class AlteracaoTests
                 f.btProcessar.PerformClick()
                 Assert.True(f.txtIBSCBS_CST.Enabled And f.txtIBSAliquota.Enabled And Not f.txtCBSAliquota.Enabled)
                 Assert.Equal({"Atenção! informar IBS_CST", "Atenção! CST não é compatível com cClass Informada.", "Atenção! informar Aliquota IBS", "Operação Concluída: 3 Processados."}, c.Textos)
+                f.btLimpar.PerformClick() ' the next batch takes none of these
+                f.txtCodigo1.Text = "00001"
+                f.txtCodigo2.Text = "00005"
+                f.Button1.PerformClick()
+                f.CheckCSTIPI.Checked = True
+                f.txtCSTIPI.Text = "50"
+                f.btProcessar.PerformClick()
+                Assert.Equal("Operação Concluída: 5 Processados.", c.Textos.Last)
             End Using
             Assert.Equal({"200;200001;0,1"}, Coluna("select distinct IBS_CST || ';' || IBS_cClassTrib || ';' || replace(IBS_AliqIBS, '.', ',') from produtos where estoque_codigo = '00003'"))
+            Assert.Equal({";;"}, Coluna("select ifnull(IBS_CST, '') || ';' || ifnull(IBS_cClassTrib, '') || ';' || ifnull(IBS_AliqIBS, '') from produtos where estoque_codigo = '00001'"))
             f.Close()
         Next
     End Sub
@@ -133,12 +146,14 @@ Public Class AlteracaoTests
 
     <Fact>
     Public Sub GerarEVerificarCodigosDeBarras()
-        Dim f = Filtrada(de:="00001", ate:="00005")
+        Dim f = Filtrada(de:="00001", ate:="9")
+        Ler(Banco, "insert into produtos (estoque_codigo, estoque_codbarras) values ('12', '')") ' a code shorter than five digits
+        f.Button1.PerformClick()
         Using c As New Caixas
             f.CheckGerarCodBarras.Checked = True
             f.btProcessar.PerformClick()
-            Assert.Equal({"Foram gerados 3 código de barras."}, c.Textos)
-            Assert.Equal({"2000000000015", "2000000000022", "123", "7891234567895", "2000000000053"}, Coluna("select estoque_codbarras from produtos order by estoque_codigo"))
+            Assert.Equal({"Foram gerados 4 código de barras."}, c.Textos)
+            Assert.Equal({"2000000000015", "2000000000022", "123", "7891234567895", "2000000000053", "2000000000121"}, Coluna("select estoque_codbarras from produtos order by estoque_codigo"))
             f.CheckGerarCodBarras.Checked = False
             f.CheckVerificarCodBarras.Checked = True
             f.Button1.PerformClick()
@@ -189,7 +204,7 @@ Public Class AlteracaoTests
             f.CheckExcluirProdutos.Checked = True
             f.DataUltimaVenda.Value = Today.AddYears(-1)
             f.btProcessar.PerformClick()
-            f.DataUltimaVenda.Value = New Date(2020, 1, 1)
+            f.DataUltimaVenda.Value = New Date(2019, 6, 3) ' 3 June, not 6 March (00003 sold on 1 May)
             f.Button1.PerformClick()
             ComSenha("segredo", Sub() f.btProcessar.PerformClick())
             Assert.Equal({"Atenção! Verificar data da última venda menor de 2 anos.", "Operação cancelada.", "Atenção! esta opção excluirá 3 Registros Filtrados., confirma ?", "Operação concluída."}, c.Textos)
