@@ -67,6 +67,7 @@ Partial Public Class CatalogoProdutos
         If MyDR.Read Then
             textbox1.Text = MyDR.Item("Qteprodutos") & " Produtos "
         End If
+        MyDR.Close()
 
         If Dir$(App_Path() & "\Produtos.ex") <> "" Then
             Dim Datahora As Date = FileDateTime(App_Path() & "\Produtos.ex")
@@ -189,6 +190,7 @@ Partial Public Class CatalogoProdutos
             Catch ex As Exception
                 MsgBox("Erro durante leitura do estoque minimo. " & Err.Description, vbCritical)
             Finally
+                MyDR.Close()
             End Try
         End If
 
@@ -239,7 +241,7 @@ Partial Public Class CatalogoProdutos
             cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-            MsgBox("Erro: ", MsgBoxStyle.Critical)
+            MsgBox("Erro: " & Err.Description, MsgBoxStyle.Critical)
         Finally
 
         End Try
@@ -270,12 +272,14 @@ Partial Public Class CatalogoProdutos
                 End If
             Catch ex As Exception
                 MsgBox("Erro Durante Leitura de Permissões de Usuário: " & Err.Description, MsgBoxStyle.OkOnly)
+            Finally
+                Conexao.Close()
             End Try
             If PermissãoParaConsultar = False Then
                 MsgBox("Usuário Sem Permissão para Consulta.", MsgBoxStyle.Critical)
                 End
             End If
-            Text = Text & "      - Usuário: " & CódigoDoUsuário & "-" & MyDR.Item("usuario")
+            Text = Text & "      - Usuário: " & CódigoDoUsuário & "-" & NomeDoUsuário
         End If
     End Sub
 
@@ -296,10 +300,13 @@ Partial Public Class CatalogoProdutos
                     Return False
                 End If
             Else
-                Return True
+                Return False
             End If
         Catch ex As Exception
             MsgBox("Erro Durante Leitura de Permissões de Usuário: " & Err.Description, MsgBoxStyle.OkOnly)
+            Return False
+        Finally
+            Conexao.Close()
         End Try
         Text = Text & " verificar permissão - " & função & " - Usuário: " & CódigoDoUsuário & "-" & MyDR.Item("usuario")
     End Function

@@ -11,7 +11,7 @@ Partial Public Class CatalogoProdutos
                 ConnectionString = "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=" & EMpresas.Usuario() & ";Password=" & CripSenha(EMpresas.Senha()) & ";Initial Catalog=" & EMpresas.NomeDoBanco() & ";Data Source=" & EMpresas.Servidor()
                 Conexao = New OleDbConnection(ConnectionString)
                 Conexao.Open()
-                ConnectionStringImposto = "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=sa;Password=<password>;Initial Catalog=ImpostoIBPT;Data Source=203.0.113.10"
+                ConnectionStringImposto = Fu_le_Meuini("Produtos", "ConexaoIBPT", 250)
                 ConnectionStringCest = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "cest.mdb"
                 ConnectionStringNCM = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "ncm.mdb"
                 ' TipoBcoDados is replaced after the branch was already chosen, so the new value
@@ -51,7 +51,7 @@ Partial Public Class CatalogoProdutos
             ConnectionStringKardex = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "Estoque" & Format(CodigoEmpresa, "00") & ".mdb"
             ConnectionStringCest = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "cest.mdb"
             ConnectionStringNCM = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "ncm.mdb"
-            ConnectionStringImposto = "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=sa;Password=<password>;Initial Catalog=ImpostoIBPT;Data Source=203.0.113.10"
+            ConnectionStringImposto = Fu_le_Meuini("Produtos", "ConexaoIBPT", 250)
         End If
     End Sub
 
@@ -125,7 +125,7 @@ Partial Public Class CatalogoProdutos
         Else
             ' Pads the user name to 20 columns so the log fields line up. Only found products are
             ' logged.
-            MeuLog.log(String.Format(Now & " - " + "Produtos" & "       - " + Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - " + "Consultando Produto. " + Codigo + " - " + Sql), App_Path() & "LOGProdutos.dat")
+            MeuLog.log(String.Format(Now & " - " + "Produtos" & "       - " + Trim(NomeDoUsuário).PadRight(20) & " - " + "Consultando Produto. " + Codigo + " - " + Sql), App_Path() & "LOGProdutos.dat")
             CamposText()
         End If
     End Function

@@ -103,13 +103,15 @@ Partial Public Class CatalogoProdutos
                     ' CloseConnection ties the connection to the reader, so closing the reader
                     ' also closes the connection.
                     MyDR = cmd.ExecuteReader(CommandBehavior.CloseConnection)
-                    If MyDR.Read Then
+                    If MyDR.Read AndAlso Not IsDBNull(MyDR("estoque_codigo")) Then
                         txtCodigo.Text = MyDR("estoque_codigo")
                         Sql = "select * from produtos where estoque_codigo ='" & txtCodigo.Text & "'"
                         Call LocalizaProduto(MyDR("estoque_codigo"), Sql)
                     End If
                 Catch ex3 As Exception
                     MsgBox(Err.Description)
+                Finally
+                    MyDR.Close()
                 End Try
                 Me.Cursor = Cursors.Default
                 ToolBar1.Buttons(7).Enabled = True
@@ -138,6 +140,8 @@ Partial Public Class CatalogoProdutos
                     End If
                 Catch ex As Exception
                     MsgBox(Err.Description)
+                Finally
+                    MyDR.Close()
                 End Try
                 Me.Cursor = Cursors.Default
                 ToolBar1.Buttons(8).Enabled = True
@@ -165,6 +169,8 @@ Partial Public Class CatalogoProdutos
                     End If
                 Catch ex As Exception
                     MsgBox(Err.Description)
+                Finally
+                    MyDR.Close()
                 End Try
                 Me.Cursor = Cursors.Default
                 ToolBar1.Buttons(9).Enabled = True

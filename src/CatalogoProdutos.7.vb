@@ -71,7 +71,7 @@ Partial Public Class CatalogoProdutos
             txtPacote.Text = ""
             ' Logs the product code and user whenever the package is null. The user name is padded
             ' to 20 columns so the log lines align.
-            MeuLog.log(String.Format(Now & " - Produtos(Pacote alterado para zero) - " & Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - Salvando Produto. " & Trim(txtCodigo.Text) & " - " & MySql), App_Path() & "LOGProdutos.dat")
+            MeuLog.log(String.Format(Now & " - Produtos(Pacote alterado para zero) - " & Trim(NomeDoUsuário).PadRight(20) & " - Salvando Produto. " & Trim(txtCodigo.Text) & " - " & MySql), App_Path() & "LOGProdutos.dat")
         Else
             txtPacote.Text = Produtos.Pacote
         End If
@@ -105,7 +105,7 @@ Partial Public Class CatalogoProdutos
         If Fu_le_Meuini("Produtos", "totalizarpedidoDeCompra", 3).Trim.ToUpper = "S" Then
             VerificarPedidosDeCompra(txtCodigo.Text.Trim)
         Else
-            txtReserva.Text = ""
+            TxtPedCompra.Text = ""
         End If
         ' The else branches above write "" into these fields, and CDbl("") in the available
         ' calculation would throw. So blanks are reset to 0 again after the totals run.

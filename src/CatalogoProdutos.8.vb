@@ -162,7 +162,7 @@ Partial Public Class CatalogoProdutos
             ' Total Imposto is totitem plus ICMS ST plus IPI, and Unit c/Imposto divides that by
             ' Qte. For example, totitem 100.00 plus ST 18.00 plus IPI 10.00 gives 128.00, which
             ' over Qte 4 gives 32.00.
-            MySql = MySql & "convert(decimal(15,2),itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi) as [Total Imposto],convert(decimal(15,2),(itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi)/itens_in.Qte) as [Unit c/Imposto],SitTributária as CST,CFOP "
+            MySql = MySql & "convert(decimal(15,2),itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi) as [Total Imposto],convert(decimal(15,2),(itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi)/nullif(itens_in.Qte,0)) as [Unit c/Imposto],SitTributária as CST,CFOP "
             MySql = MySql & "from Itens_in,Fornecedores "
             MySql = MySql & "where itens_in.codfor=forn_codigo and  itens_in.coditem=? and flag='A' "
             MySql = MySql & "order by itens_in.DataEntrada Desc "
@@ -174,7 +174,7 @@ Partial Public Class CatalogoProdutos
             MySql = MySql & "itens_in.Qte,format(itens_in.Unitário,'0.00') as Unitário, "
             MySql = MySql & "format(itens_in.Qte * itens_in.Unitário,'0.00') as Total,format(Pericm,'0.00') as [%ICMS],format(ValIcms,'0.00') as [VR ICMS],format(peripi,'0.00') as [%IPI], "
             MySql = MySql & "format(itens_in.valipi,'0.00') as [VR IPI],format(Itens_in.BaseIcmsSubst,'0.00') as [BaseIcmsST],format(Itens_in.ValorIcmsSubst,'0.00') as [IcmsST],"
-            MySql = MySql & "format(itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi,'0.00') as [Total Imposto],format((itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi)/itens_in.Qte,'0.00') as [Unit c/Imposto],SitTributária as CST,CFOP "
+            MySql = MySql & "format(itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi,'0.00') as [Total Imposto],format(iif(itens_in.Qte=0,null,(itens_in.totitem+Itens_in.ValorIcmsSubst+itens_in.valipi)/itens_in.Qte),'0.00') as [Unit c/Imposto],SitTributária as CST,CFOP "
             MySql = MySql & "from Itens_in,Fornecedores "
             MySql = MySql & "where itens_in.codfor=forn_codigo and  itens_in.coditem=? and flag='A' "
             MySql = MySql & "order by itens_in.DataEntrada Desc "
@@ -233,7 +233,7 @@ Partial Public Class CatalogoProdutos
         DataGridViewEntradas.Columns(9).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridViewEntradas.Columns(10).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridViewEntradas.Columns(11).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        DataGridViewEntradas.Columns(12).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
+        DataGridViewEntradas.Columns(12).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         DataGridViewEntradas.Columns(13).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
         Cursor = Cursors.Default
@@ -294,6 +294,7 @@ Partial Public Class CatalogoProdutos
                     ' reads only the leading number, so "12a" becomes "00012" and non-numeric text
                     ' becomes "00000". Values above 99999 keep all their digits.
                     txtCodigo.Text = Format(Val(txtCodigo.Text), "00000")
+                    If oProdutos.ConsultarProdutoPorCódigo(txtCodigo.Text) IsNot Nothing Then ws_opção = "Alterar"
 
                 Else
                     MySql = " select max(estoque_codigo) as [CodigoMax] from produtos "

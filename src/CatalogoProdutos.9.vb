@@ -100,10 +100,9 @@ Partial Public Class CatalogoProdutos
       ws_erro = 1
       Exit Sub
     Else
-      ' A value over 100 only warns. The two branches differ only in the decimal separator of the
-      ' limit, and CDbl reads it with the current culture.
+      ' A value over 100 only warns.
       If TipoBcoDados = "SQL" Then
-        If CDbl(Tributo.Text) > CDbl("100.00") Or CDbl(TributoST.Text) > CDbl("100.00") Then
+        If CDbl(Tributo.Text) > 100 Or CDbl(TributoST.Text) > 100 Then
 
           MsgBox("Atenção! Verificar valores do Imposto IBPT.", vbCritical + vbOKOnly)
         End If
@@ -115,7 +114,7 @@ Partial Public Class CatalogoProdutos
       End If
 
       ' Filled before CDbl, which would fail on empty text.
-      If txtAtacado.Text = "" Then
+      If Trim(txtAtacado.Text) = "" Then
         txtAtacado.Text = 0
       End If
       ' A wholesale price with no minimum quantity only warns.

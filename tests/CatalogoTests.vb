@@ -35,22 +35,26 @@ Public Class CatalogoTests
     <InlineData(False)>
     <InlineData(True)>
     Public Sub NavegaPelaBarraMostraProdutoEAbas(sql As Boolean)
-        Ler(Loja(sql), "insert into pedidos values (1, '2024-05-14', '00002', 3, 'Aberto')")
+        Dim banco = Loja(sql)
+        Ler(banco, "insert into pedidos values (1, '2024-05-14', '00002', 3, 'Aberto'), (2, '2024-05-14', '00002', 1, 'Reserva')")
         EscreveIni("Produtos", "CalculaMargem", "S")
         EscreveIni("Produtos", "totalizarpedidosemaberto", "S")
+        EscreveIni("Produtos", "totalizarpedidosemReserva", "S") ' and not those of purchase orders
         Dim f = InicioTests.AbrirCatalogo()
         Using c As New Caixas
             Clicar(f, f.UltimoRegistro)
             Assert.Equal("Borracha", f.txtDescricao.Text)
             Clicar(f, f.RegistroAnterior)
             Assert.Equal("00002", f.txtCodigo.Text)
-            Assert.Equal({"Lápis", "2,50", "7", "3", "4", "Escolar", "25,00", "13,45"}, {f.txtDescricao.Text, f.txtAVista.Text, f.txtSaldoAtual.Text, f.txtPedidos.Text, f.txtDisponível.Text, f.txtLinha.Text, f.txtMargemAVista.Text, f.Tributo.Text})
+            Assert.Equal({"Lápis", "2,50", "7", "3", "3", "Escolar", "25,00", "13,45"}, {f.txtDescricao.Text, f.txtAVista.Text, f.txtSaldoAtual.Text, f.txtPedidos.Text, f.txtDisponível.Text, f.txtLinha.Text, f.txtMargemAVista.Text, f.Tributo.Text})
             Assert.Equal({1, 1, 1}, {f.DataGridViewCompras.Rows.Count, f.DataGridViewEntradas.Rows.Count, f.DataGridViewAjuste.Rows.Count})
             Clicar(f, f.PrimeiroRegistro1)
             Assert.Equal("Caneta", f.txtDescricao.Text)
             Clicar(f, f.RegistroAnterior)
             Clicar(f, f.ProximoRegistro)
             Assert.Equal("00002", f.txtCodigo.Text)
+            Ler(banco, "delete from produtos")
+            Clicar(f, f.PrimeiroRegistro1)
             Assert.Empty(c.Textos)
         End Using
         f.Dispose()
@@ -123,10 +127,12 @@ Public Class CatalogoTests
             Clicar(f, f.Salvar)
             Assert.Equal({"00004", "4,90", "13,45", "20,10", "Escolar", "UN"}, {f.txtCodigo.Text, f.txtAVista.Text, f.Tributo.Text, f.TributoST.Text, f.txtLinha.Text, f.txtUnidade.Text})
             f.txtAVista.Text = "5,10"
+            f.txtAtacado.Text = " "
+            f.txtCodigo.Text = "4" ' the same product, typed without its zeros
             Tecla(f, Keys.F10)
             Assert.Equal({"NCM 99999999 não encontrado na tabela IBPT.", "Operação concluída.", "Operação concluída."}, c.Textos)
         End Using
-        Dim p = Ler(banco, "select * from produtos where estoque_codigo = '00004'").Rows(0)
+        Dim p = Ler(banco, "select * from produtos where estoque_codigo = '00004'").Rows.Cast(Of DataRow).Single
         Assert.Equal("Marcador|MK-1|5,1|96082000|000|1|13,45|20,1", String.Join("|", {p("estoque_descrição"), p("estoque_referência"), p("estoque_avista"), p("NCM"), p("SitTributária"), p("estoque_linha"), p("tributo"), p("tributoST")}))
         Dim log = File.ReadAllText(App_Path() & "LOGProdutos.dat")
         Assert.Contains("Salvando Produto. 00004 - insert into produtos", log)
@@ -183,7 +189,7 @@ Public Class CatalogoTests
     <InlineData(0, 1)>
     Public Sub UsuarioSalvaEExcluiSoComAPermissaoDaFuncao13(altera As Integer, exclui As Integer)
         Dim banco = Loja()
-        Ler(banco, "insert into usuario values (5, 'JOAO', '')")
+        Ler(banco, "insert into usuario values (5, 'JOAO BATISTA DOS SANTOS', '')") ' over the log's 20 columns
         Ler(banco, "insert into permissao values (5, 13, ?, ?, 1)", altera, exclui)
         SaveSetting("Garmevio", "Usuário", "CódigoDoUsuário", "5")
         Dim f = InicioTests.AbrirCatalogo()
@@ -196,7 +202,7 @@ Public Class CatalogoTests
             Assert.Equal(altera = 0, c.Textos.Contains("Usuário Não tem Permissão Para Alterar."))
             Assert.Equal(exclui = 0, c.Textos.Contains("Usuário Não tem Permissão Para Excluir."))
         End Using
-        Assert.Contains("Usuário: 5-JOAO", f.Text)
+        Assert.Contains("Usuário: 5-JOAO BATISTA DOS SANTOS", f.Text)
         Assert.Equal(If(exclui = 1, "", If(altera = 1, "Lápis HB", "Lápis")), String.Join("", Ler(banco, "select estoque_descrição from produtos where estoque_codigo = '00002'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
         f.Dispose()
     End Sub

@@ -35,7 +35,8 @@ Friend Module TestDb
     Function NovaLoja(Optional sql As Boolean = False) As String
         TipoBcoDados = ""
         ArquivoIni = App_Path() & "estoque.ini"
-        File.WriteAllLines(ArquivoIni, {"[Sistema]", "DecimalValor=2", "[Produtos]", "ValidadeIBPT=31/12/2099", "ListarEstoqueMinimo=N"})
+        File.WriteAllLines(ArquivoIni, {"[Sistema]", "DecimalValor=2", "[Produtos]", "ValidadeIBPT=31/12/2099", "ListarEstoqueMinimo=N",
+             "ConexaoIBPT=Provider=SQLOLEDB.1;User ID=sa;Password=<password>;Initial Catalog=ImpostoIBPT;Data Source=localhost"})
         Dim pasta = Directory.CreateDirectory(App_Path() & "sqlserver").FullName
         CriarBanco(Path.Combine(pasta, "ImpostoIBPT.db"), "ImpostoIBPT")
         Dim empresas = CriarBanco(App_Path() & "Empresa.mdb", "Empresa")
