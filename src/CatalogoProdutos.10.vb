@@ -69,7 +69,7 @@ Partial Public Class CatalogoProdutos
         Try
             cmd.Connection.Open()
             cmd.ExecuteNonQuery()
-            MeuLog.log(String.Format(Now & " - " + "Produtos" & "       - " + Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - " + "Excluindo Produto. " + Trim(txtCodigo.Text) + " - " + MySql), App_Path() & "LOGProdutos.dat")
+            MeuLog.log(String.Format(Now & " - " + "Produtos" & "       - " + Trim(NomeDoUsuário).PadRight(20) & " - " + "Excluindo Produto. " + Trim(txtCodigo.Text) + " - " + MySql), App_Path() & "LOGProdutos.dat")
             LimparCampos()
             MsgBox("Produto Excluído.", MsgBoxStyle.Information)
         Catch ex As Exception
@@ -121,7 +121,7 @@ Partial Public Class CatalogoProdutos
         cmd.Connection.Open()
         cmd.ExecuteNonQuery()
         Conexao.Close()
-        MeuLog.log(String.Format(Now & " - " + "Produtos" & "       - " + Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - " + "Salvando Produto. " + Trim(txtCodigo.Text) + " - " + MySql), App_Path() & "LOGProdutos.dat")
+        MeuLog.log(String.Format(Now & " - " + "Produtos" & "       - " + Trim(NomeDoUsuário).PadRight(20) & " - " + "Salvando Produto. " + Trim(txtCodigo.Text) + " - " + MySql), App_Path() & "LOGProdutos.dat")
         Produtos = oProdutos.ConsultarProdutoPorCódigo(Trim(txtCodigo.Text))
         CamposText()
         MsgBox("Operação concluída.", MsgBoxStyle.Information)

@@ -39,7 +39,7 @@ Public Class FrmTransferirEstoque
             MsgBox(ex.Message, MsgBoxStyle.Critical, Text)
             Exit Sub
         End Try
-        MeuLog.log(String.Format(Now & " - Transferência de estoque - " & Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - Produto. " & Produto.estoque_codigo & " - Quantidade: " & Qtde & " - Para: " & ComboEmpresa.Text), App_Path() & "LOGProdutos.dat")
+        MeuLog.log(String.Format(Now & " - Transferência de estoque - " & Trim(NomeDoUsuário).PadRight(20) & " - Produto. " & Produto.estoque_codigo & " - Quantidade: " & Qtde & " - Para: " & ComboEmpresa.Text), App_Path() & "LOGProdutos.dat")
         MsgBox("Transferência efetuada.", MsgBoxStyle.Information, Text)
         txtquantidade.Text = ""
     End Sub

@@ -42,6 +42,8 @@ Public Class FrmEtiquetas
         g.DrawRectangle(Pens.Black, 10, 100, 350, 60)
 
         g.DrawString(CodBarras, fonte2, Brushes.Black, 120, 165)
+        fonte1.Dispose()
+        fonte2.Dispose()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -159,6 +159,8 @@ Public Class FrmServiços
             MsgBox(Err.Description, MsgBoxStyle.OkOnly)
 
             Exit Sub
+        Finally
+            Conexao.Close()
         End Try
 
 
@@ -167,11 +169,12 @@ Public Class FrmServiços
 
 
         MySql = " INSERT INTO servicos(codpro,Servico,Valor1,Valor2,Valor3,obs,ultimaAlteração) "
-        ' obs is stored as a single space. The change date is written as a literal in the current
-        ' culture's short date format, not as a parameter.
-        MySql = MySql & " VALUES(?,?,?,?,?,' ','" & Today.ToShortDateString & "')"
+        ' obs is stored as a single space. The change date is written as a literal, not as a
+        ' parameter.
+        MySql = MySql & " VALUES(?,?,?,?,?,' ','" & ConverteDataSQL(Today) & "')"
         cmd = New OleDbCommand(MySql, Conexao)
         Try
+            Conexao.Close()
             Conexao = New OleDb.OleDbConnection(ConnectionString)
             cmd = New OleDb.OleDbCommand(MySql, Conexao)
             ' Prices are passed as the box text, so the provider converts them.
@@ -244,7 +247,7 @@ Public Class FrmServiços
 
                     ' Rows are found by codpro and servico. The three prices must be added first,
                     ' in SET order, then codpro and servico.
-                    MySql = " update servicos set valor1=?,valor2=?,valor3=?,UltimaAlteração='" & Today.ToShortDateString & "' where  codpro=? and servico =?"
+                    MySql = " update servicos set valor1=?,valor2=?,valor3=?,UltimaAlteração='" & ConverteDataSQL(Today) & "' where  codpro=? and servico =?"
                     cmd = New OleDbCommand(MySql, Conexao)
 
                     Try
@@ -442,12 +445,15 @@ Public Class FrmServiços
                 ' This is reached only after ExecuteNonQuery returns, so a failed delete is not
                 ' logged. The user name is padded to 20 characters so log entries line up, e.g. a
                 ' 3-letter name gets 17 spaces.
-                MeuLog.log(String.Format(Now & " - Serviço excluído - " & Trim(NomeDoUsuário) & Space(20 - Len(Trim(NomeDoUsuário))) & " - Produto. " & Me.DataGridView1.SelectedRows(0).Cells("código").Value & " - Serviço: " & Me.DataGridView1.SelectedRows(0).Cells("serviço").Value & " " & MySql), App_Path() & "LOGProdutos.dat")
+                MeuLog.log(String.Format(Now & " - Serviço excluído - " & Trim(NomeDoUsuário).PadRight(20) & " - Produto. " & Me.DataGridView1.SelectedRows(0).Cells("código").Value & " - Serviço: " & Me.DataGridView1.SelectedRows(0).Cells("serviço").Value & " " & MySql), App_Path() & "LOGProdutos.dat")
 
                 Conexao.Close()
 
             Catch ex As Exception
                 MsgBox("Erro ao excluir serviços. " & Err.Description, MsgBoxStyle.Critical)
+                Exit Sub
+            Finally
+                Conexao.Close()
             End Try
 
             MsgBox("Registro excluido.", MsgBoxStyle.Information)
@@ -708,7 +714,7 @@ Public Class FrmServiços
                     ' above always has something after its comma. If all three boxes are blank,
                     ' only the date changes. The date is written as a literal in the current
                     ' culture's short format.
-                    MySql = MySql & " UltimaAlteração='" & Today.ToShortDateString & "' where  codpro=? and servico =?"
+                    MySql = MySql & " UltimaAlteração='" & ConverteDataSQL(Today) & "' where  codpro=? and servico =?"
                     cmd = New OleDbCommand(MySql, Conexao)
                     Try
                         Conexao = New OleDb.OleDbConnection(ConnectionString)

@@ -201,6 +201,7 @@ Public Class CatalogoTests
             Tecla(f, Keys.F3)
             Assert.Equal(altera = 0, c.Textos.Contains("Usuário Não tem Permissão Para Alterar."))
             Assert.Equal(exclui = 0, c.Textos.Contains("Usuário Não tem Permissão Para Excluir."))
+            Assert.DoesNotContain(c.Textos, Function(t) t.StartsWith("Erro"))
         End Using
         Assert.Contains("Usuário: 5-JOAO BATISTA DOS SANTOS", f.Text)
         Assert.Equal(If(exclui = 1, "", If(altera = 1, "Lápis HB", "Lápis")), String.Join("", Ler(banco, "select estoque_descrição from produtos where estoque_codigo = '00002'").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
