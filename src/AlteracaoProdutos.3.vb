@@ -675,7 +675,7 @@ Partial Public Class AlteracaoProdutos
         MsgBox("Operação Concluída: " & Registros & " Processados.", vbInformation, "Garmevio")
 
         'log alteraçao
-        MeuLog.log(String.Format(Now & " - Alteracao Produtos em lote - " & Trim(NomeDoUsuário).PadRight(20) & " - " & Empresas.NomeDaEmpresa & " " & ws_opção & " " & ws_filtro), PastaSistema & "LOGProdutos.dat")
+        MeuLog.log(String.Format(Now & " - Alteracao Produtos em lote - " & Trim(NomeDoUsuário).PadRight(20) & " - " & Empresas.NomeDaEmpresa & " " & ws_opção & " (" & String.Join("; ", Valores) & ") " & ws_filtro), PastaSistema & "LOGProdutos.dat")
 
     End Sub
 

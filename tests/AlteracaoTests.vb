@@ -141,6 +141,7 @@ Public Class AlteracaoTests
         Assert.Equal({"", "50"}, Ler(filial, "select ifnull(SitTribIpi, '') from produtos order by 1").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         Assert.Equal({"", "50", "50", "50", ""}, Coluna("select ifnull(SitTribIpi, '') from produtos order by estoque_codigo"))
         Assert.Contains("Alteracao Produtos em lote", File.ReadAllText(App_Path() & "LOGProdutos.dat"))
+        Assert.Contains("sittribipi=? (50)", File.ReadAllText(App_Path() & "LOGProdutos.dat")) ' with the value it wrote
         f.Close()
     End Sub
 
