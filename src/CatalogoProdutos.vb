@@ -6,6 +6,10 @@ Imports PDV_Easy2.Venda
 Imports Entidades.ModelNFe
 Imports System.Web.Script.Serialization
 Imports System.Net.Http
+Imports System.Net.Http.Headers
+Imports System.Net.Http.Formatting
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
 
 
 Partial Public Class CatalogoProdutos
