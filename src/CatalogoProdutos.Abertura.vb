@@ -16,14 +16,13 @@ Partial Public Class CatalogoProdutos
         If e.KeyCode = Keys.F12 Then End
     End Sub
 
-    Private Sub catalogoProdutos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub CatalogoProdutos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Mono's Application.Exit closes this form again: only the first close ends the program.
         If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub CatalogoProdutos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim jaAberto As Boolean = Diagnostics.Process.GetProcessesByName(Diagnostics.Process.GetCurrentProcess.ProcessName).Length > 1
-        jaAberto = Diagnostics.Process.GetProcessesByName(Diagnostics.Process.GetCurrentProcess.ProcessName).GetUpperBound(0) > 0
         If jaAberto Then
             If MsgBox("Aplicativo Já Esta Aberto, Deseja Abrir Outra Tela ?", MsgBoxStyle.YesNo) = vbNo Then End
         End If
@@ -39,7 +38,7 @@ Partial Public Class CatalogoProdutos
         ArquivoIni = App_Path() & "estoque.ini"
         CarregarEmpresas()
         AbreBancoDados(CódigoDaEmpresa)
-        EmpresaRemetente = EMpresas.Fantasia
+        EmpresaRemetente = Empresas.Fantasia
 
         If Val(Fu_le_Meuini("Sistema", "DecimalValor", 10)) > 0 Then
             DecimalValor = Fu_le_Meuini("Sistema", "DecimalValor", 10)
@@ -70,8 +69,7 @@ Partial Public Class CatalogoProdutos
         MyDR.Close()
 
         If Dir$(App_Path() & "\Produtos.ex") <> "" Then
-            Dim Datahora As Date = FileDateTime(App_Path() & "\Produtos.ex")
-            Text = Text & " - " & Datahora & " - Empresa: " & EMpresas.Código + " - " + EMpresas.j
+            Text = Text & " - " & FileDateTime(App_Path() & "\Produtos.ex") & " - Empresa: " & Empresas.Código + " - " + Empresas.j
         End If
 
         txtSaldoAnterior.Enabled = False
@@ -105,7 +103,7 @@ Partial Public Class CatalogoProdutos
         txtOrigem.Items.Add("7 - Estrangeira - Adquirida no Mercado Interno, sem similar nacional")
         txtOrigem.Items.Add("8 - Nacional - importação superior a 70%")
 
-        If EMpresas.Regime = "1" Or EMpresas.Regime = "2" Then
+        If Empresas.Regime = "1" Or Empresas.Regime = "2" Then
             txtSit2.Items.Add("      Simples Nacional:")
             txtSit2.Items.Add("101 - Tributada Com Permissão de Crédito")
             txtSit2.Items.Add("102 - Tributada Sem Permissão de Crédito")
@@ -117,7 +115,7 @@ Partial Public Class CatalogoProdutos
             txtSit2.Items.Add("400 - Não Tributada")
             txtSit2.Items.Add("500 - Icms Cobrado Anteriormente por ST ou por Antecipação")
             txtSit2.Items.Add("900 - Outros")
-        ElseIf EMpresas.Regime = "3" Then
+        ElseIf Empresas.Regime = "3" Then
             txtSit2.Items.Add("     Tributação Normal:")
             txtSit2.Items.Add("00 - Tributada Integralmente")
             txtSit2.Items.Add("10 - Tributada Com Cobrança do Icms por ST")
@@ -144,7 +142,7 @@ Partial Public Class CatalogoProdutos
             MascaraQtde = Trim(Fu_le_Meuini("sistema", "MascaraQtde", 10))
             MascaraQtde = Replace(MascaraQtde, ",", ".")
         Else
-            MascaraQtde = 0
+            MascaraQtde = "0"
         End If
 
         If Trim(Fu_le_Meuini("Produtos", "ValidadeIBPT", 15)) = "" Then
@@ -212,8 +210,6 @@ Partial Public Class CatalogoProdutos
         ComboDespesa.Visible = True
         ComboDespesa.Items.Clear()
         ComboDespesa.Items.Add("")
-        ComboDespesa.Items.Clear()
-        ComboDespesa.Items.Add("")
         Conexao = New OleDbConnection(ConnectionString)
         MySql = " select distinct apelido from PlanoContas where tipo = 'Débito' and apelido <> '' order by apelido  "
         cmd = New OleDbCommand(MySql, Conexao)
@@ -235,17 +231,15 @@ Partial Public Class CatalogoProdutos
         Label36.Visible = True
     End Sub
 
-    Function ExecutaComando(MySql As String)
+    Sub ExecutaComando(ComandoSql As String)
         Try
-            cmd = New OleDbCommand(MySql, Conexao)
+            cmd = New OleDbCommand(ComandoSql, Conexao)
             cmd.CommandTimeout = 0
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Erro: " & Err.Description, MsgBoxStyle.Critical)
-        Finally
-
         End Try
-    End Function
+    End Sub
 
     Private Sub VerificarUsuário()
         If CódigoDoUsuário = "999" Then
@@ -257,7 +251,7 @@ Partial Public Class CatalogoProdutos
             PermissãoParaAlterar = False
             PermissãoParaExcluir = False
             PermissãoParaConsultar = False
-            MySql = " SELECT * frOM Permissao,usuario  WHERE permissao.idusuario = ? and usuario.idusuario=permissao.idusuario and  idfuncao=" & 13
+            MySql = " SELECT * frOM Permissao,usuario  WHERE permissao.idusuario = ? and usuario.idusuario=permissao.idusuario and  idfuncao=13"
             cmd = New OleDbCommand(MySql, Conexao)
             cmd.Parameters.AddWithValue("@idusuario", CLng(Val(CódigoDoUsuário)))
             Try
@@ -312,26 +306,26 @@ Partial Public Class CatalogoProdutos
     End Function
 
     Private Sub CarregarEmpresas()
-        EMpresas = OEmpresas.ConsultarEmpresaPorCódigo(CódigoDaEmpresa)
-        If EMpresas Is Nothing Then
+        Empresas = oEmpresas.ConsultarEmpresaPorCódigo(CódigoDaEmpresa)
+        If Empresas Is Nothing Then
             MsgBox("Empresa " & CódigoDaEmpresa & " não localizada, configurando empresa padrão(1).", MsgBoxStyle.Critical)
-            EMpresas = OEmpresas.ConsultarEmpresaPorCódigo(1)
-            If EMpresas Is Nothing Then
+            Empresas = oEmpresas.ConsultarEmpresaPorCódigo(1)
+            If Empresas Is Nothing Then
                 MsgBox("Empresa " & CódigoDaEmpresa & " não localizada.", MsgBoxStyle.Critical)
                 End
             End If
         End If
-        If EMpresas.TipoBcoDados = "SQL" Then
+        If Empresas.TipoBcoDados = "SQL" Then
             TipoBcoDados = "SQL"
-        ElseIf EMpresas.TipoBcoDados = "POSTGRESQL" Then
+        ElseIf Empresas.TipoBcoDados = "POSTGRESQL" Then
             TipoBcoDados = "POSTGRESQL"
         End If
-        TipoDataSql = EMpresas.TipoDataSQL
-        If EMpresas.j.ToUpper.Contains("ALFAVERDE") Then
+        TipoDataSql = Empresas.TipoDataSQL
+        If Empresas.j.ToUpper.Contains("ALFAVERDE") Then
             SaveSetting("Garmevio", "Empresa", "CódigoDaEmpresa", 2)
             CódigoDaEmpresa = 2
         End If
-        BancoDeDados = EMpresas.BancoDeDados
+        BancoDeDados = Empresas.BancoDeDados
         VerificarNomeDoBancoDados()
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class CatalogoProdutos
 
         If TipoBcoDados = "SQL" Then
             Try
-                ConnectionString = "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=" & EMpresas.Usuario() & ";Password=" & CripSenha(EMpresas.Senha()) & ";Initial Catalog=" & EMpresas.NomeDoBanco() & ";Data Source=" & EMpresas.Servidor()
+                ConnectionString = "Provider=SQLOLEDB.1;Persist Security Info=False;Connect Timeout=900; User ID=" & Empresas.Usuario() & ";Password=" & CripSenha(Empresas.Senha()) & ";Initial Catalog=" & Empresas.NomeDoBanco() & ";Data Source=" & Empresas.Servidor()
                 Conexao = New OleDbConnection(ConnectionString)
                 Conexao.Open()
                 ConnectionStringImposto = Fu_le_Meuini("Produtos", "ConexaoIBPT", 250)
@@ -16,8 +16,8 @@ Partial Public Class CatalogoProdutos
                 ConnectionStringNCM = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "ncm.mdb"
                 ' TipoBcoDados is replaced after the branch was already chosen, so the new value
                 ' only affects later calls.
-                TipoDataSql = EMpresas.TipoDataSQL()
-                TipoBcoDados = EMpresas.TipoBcoDados()
+                TipoDataSql = Empresas.TipoDataSQL()
+                TipoBcoDados = Empresas.TipoBcoDados()
                 ' Company 3 gives "Estoque03.mdb". Codes of 1 or less all share "Estoque01.mdb".
                 If CódigoDaEmpresa > 1 Then
                     ConnectionStringKardex = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "Estoque" & Format(CDbl(CódigoDaEmpresa), "00") & ".mdb"
@@ -39,13 +39,13 @@ Partial Public Class CatalogoProdutos
 
             ' This sets PastaSistema, which the Kardex, CEST and NCM paths below depend on.
             VerificarNomeDoBancoDados()
-            ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & EMpresas.BancoDeDados() & ";User Id=admin;Password=;"
+            ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Empresas.BancoDeDados() & ";User Id=admin;Password=;"
             Conexao = New System.Data.OleDb.OleDbConnection(ConnectionString)
             If Not System.IO.File.Exists(BancoDeDados) Then
-                MsgBox("Atenção! Banco de Dados " & EMpresas.BancoDeDados() & ", Não Encontrado.", MsgBoxStyle.Critical)
+                MsgBox("Atenção! Banco de Dados " & Empresas.BancoDeDados() & ", Não Encontrado.", MsgBoxStyle.Critical)
                 End
             End If
-            ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & EMpresas.BancoDeDados()
+            ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Empresas.BancoDeDados()
             ' Unlike the SQL branch, this branch has no special case. Company 12 gives
             ' "Estoque12.mdb".
             ConnectionStringKardex = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PastaSistema & "Estoque" & Format(CodigoEmpresa, "00") & ".mdb"
@@ -105,14 +105,14 @@ Partial Public Class CatalogoProdutos
     ''' </summary>
     Private Sub VerificarNomeDoBancoDados()
         NomeDoBancoDados = Nothing
-        Dim III As Integer
-        III = BancoDeDados.Length
-        For III = III To 1 Step -1
+        Dim Posicao As Integer
+        Posicao = BancoDeDados.Length
+        For Posicao = Posicao To 1 Step -1
 
-            If Mid(BancoDeDados, III, 1) = "\" Then Exit For
-            NomeDoBancoDados = Mid(BancoDeDados, III, 1) + NomeDoBancoDados
+            If Mid(BancoDeDados, Posicao, 1) = "\" Then Exit For
+            NomeDoBancoDados = Mid(BancoDeDados, Posicao, 1) + NomeDoBancoDados
         Next
-        PastaSistema = Mid(BancoDeDados, 1, III)
+        PastaSistema = Mid(BancoDeDados, 1, Posicao)
     End Sub
 
     Public Function LocalizaProduto(ByVal Codigo As String, ByVal Sql As String) As String

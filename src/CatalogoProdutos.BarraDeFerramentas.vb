@@ -32,10 +32,10 @@ Partial Public Class CatalogoProdutos
                 End If
                 ' Disabling Salvar during the save stops a second click from starting a parallel
                 ' save.
-                ToolBar1.Buttons(1).Enabled = False
+                Salvar.Enabled = False
                 Me.Cursor = Cursors.WaitCursor
                 SalvarProduto()
-                ToolBar1.Buttons(1).Enabled = True
+                Salvar.Enabled = True
                 Me.Cursor = Cursors.Default
             Case "LimparProdutos"
                 LimparCampos()
@@ -74,9 +74,7 @@ Partial Public Class CatalogoProdutos
                 ' If the form was closed, Show brings up a fresh default instance.
                 procuraprodutos.Show()
             Case "Procurar2"
-                ' Buttons are addressed by position, so reordering the toolbar changes which
-                ' button each case disables.
-                ToolBar1.Buttons(6).Enabled = False
+                ToolBarButton1.Enabled = False
 
                 Me.Cursor = Cursors.WaitCursor
                 Call LimparCampos()
@@ -90,10 +88,10 @@ Partial Public Class CatalogoProdutos
                 End If
                 procuraprodutos2.Show()
 
-                ToolBar1.Buttons(6).Enabled = True
+                ToolBarButton1.Enabled = True
                 Me.Cursor = Cursors.Default
             Case "PrimeiroRegistro"
-                ToolBar1.Buttons(7).Enabled = False
+                PrimeiroRegistro1.Enabled = False
                 Me.Cursor = Cursors.WaitCursor
                 Conexao = New OleDbConnection(ConnectionString)
                 Sql = "select top 1 min(estoque_codigo) AS estoque_codigo from produtos "
@@ -108,16 +106,16 @@ Partial Public Class CatalogoProdutos
                         Sql = "select * from produtos where estoque_codigo ='" & txtCodigo.Text & "'"
                         Call LocalizaProduto(MyDR("estoque_codigo"), Sql)
                     End If
-                Catch ex3 As Exception
+                Catch ex As Exception
                     MsgBox(Err.Description)
                 Finally
                     MyDR.Close()
                 End Try
                 Me.Cursor = Cursors.Default
-                ToolBar1.Buttons(7).Enabled = True
+                PrimeiroRegistro1.Enabled = True
 
             Case "RegistroAnterior"
-                ToolBar1.Buttons(8).Enabled = False
+                RegistroAnterior.Enabled = False
                 Me.Cursor = Cursors.WaitCursor
                 Conexao = New OleDbConnection(ConnectionString)
                 ' The nearest lower code is the maximum below the current one. The parameter is
@@ -144,10 +142,10 @@ Partial Public Class CatalogoProdutos
                     MyDR.Close()
                 End Try
                 Me.Cursor = Cursors.Default
-                ToolBar1.Buttons(8).Enabled = True
+                RegistroAnterior.Enabled = True
 
             Case "ProximoRegistro"
-                ToolBar1.Buttons(9).Enabled = False
+                ProximoRegistro.Enabled = False
                 Me.Cursor = Cursors.WaitCursor
                 Conexao = New OleDbConnection(ConnectionString)
                 Sql = "select top 1 min(estoque_codigo) AS Codigo from produtos where estoque_codigo > ?"
@@ -173,10 +171,10 @@ Partial Public Class CatalogoProdutos
                     MyDR.Close()
                 End Try
                 Me.Cursor = Cursors.Default
-                ToolBar1.Buttons(9).Enabled = True
+                ProximoRegistro.Enabled = True
 
             Case "UltimoRegistro"
-                ToolBar1.Buttons(10).Enabled = False
+                UltimoRegistro.Enabled = False
                 Me.Cursor = Cursors.WaitCursor
                 Conexao = New OleDbConnection(ConnectionString)
                 Sql = "select top 1 max(estoque_codigo) AS Codigo from produtos "
@@ -196,7 +194,7 @@ Partial Public Class CatalogoProdutos
                     MsgBox(Err.Description)
                 End Try
                 Me.Cursor = Cursors.Default
-                ToolBar1.Buttons(10).Enabled = True
+                UltimoRegistro.Enabled = True
             Case "Custos"
                 MsgBox("Opção Não Liberada.", MsgBoxStyle.Information)
             Case "Configurações"
@@ -212,9 +210,9 @@ Partial Public Class CatalogoProdutos
 
             Case "Serviços"
 
-                ' The value of EMpresas.j decides between rebuilding the product index and opening
+                ' The value of Empresas.j decides between rebuilding the product index and opening
                 ' the services form.
-                If EMpresas.j.ToUpper = "NOSSA LOJA" Then
+                If Empresas.j.ToUpper = "NOSSA LOJA" Then
                     ' The index is dropped first because creating it again under the same name
                     ' fails while the old one exists.
                     ExecutaComando("drop index código on produtos")
@@ -258,11 +256,9 @@ Partial Public Class CatalogoProdutos
 
             Case "EstoqueMinimo"
 
-                Dim lista As String = Fu_le_Meuini("Produtos", "ListarEstoqueMinimo", 3)
-
                 ' The user is asked only when the ini value is "N". The file is set to "S" only on
                 ' Yes, and the report below runs whatever the answer.
-                If lista.Trim.ToUpper = "N" Then
+                If Fu_le_Meuini("Produtos", "ListarEstoqueMinimo", 3).Trim.ToUpper = "N" Then
                     If MsgBox("Deseja visualizar o estoque mínimo na abertura da tela?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                         EscreveIni("Produtos", "ListarEstoqueMinimo", "S")
                     End If
@@ -324,32 +320,25 @@ Partial Public Class CatalogoProdutos
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
-
-        ' ShowDialog blocks until the form closes, so the reference is cleared only after the user
-        ' is done.
         Dim linha As New linhas()
         linha.ShowDialog()
-        linha = Nothing
 
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         Dim s As New setores
         s.ShowDialog()
-        s = Nothing
 
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
         Dim s As New marca
         s.ShowDialog()
-        s = Nothing
     End Sub
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         Dim s As New locais
         s.ShowDialog()
-        s = Nothing
     End Sub
 
     Private Sub atualizacao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btAtualizacoes.Click

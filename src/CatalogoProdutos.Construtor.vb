@@ -10,7 +10,7 @@ Partial Public Class CatalogoProdutos
         MyBase.New()
         InitializeComponent()
         oProdutos = New BLL.Produtos
-        OEmpresas = New BLL.Empresa
+        oEmpresas = New BLL.Empresa
     End Sub
 
 #End Region

@@ -25,7 +25,7 @@ Partial Public Class CatalogoProdutos
     ''' </summary>
     Private Sub CamposText()
 
-        For Each Lista In {txtUnidade, txtECF, ComboCCusto} : Lista.SelectedIndex = -1 : Next ' lists the product may leave blank
+        For Each Combo In {txtUnidade, txtECF, ComboCCusto} : Combo.SelectedIndex = -1 : Next ' lists the product may leave blank
         txtCodigo.Text = Produtos.estoque_codigo
         txtDescricao.Text = Produtos.estoque_descrição
         txtReferencia.Text = Produtos.estoque_referência
@@ -57,11 +57,7 @@ Partial Public Class CatalogoProdutos
         If IsDBNull(Produtos.estoque_Cadastro) Then
             txtCadastro.Text = ""
         Else
-            If TipoBcoDados = "SQL" Then
-                txtCadastro.Text = Produtos.estoque_Cadastro
-            Else
-                txtCadastro.Text = Produtos.estoque_Cadastro
-            End If
+            txtCadastro.Text = Produtos.estoque_Cadastro
         End If
         txtICMS.Text = FormatNumber(Produtos.estoque_icms, 2)
         txtComissao.Text = FormatNumber(Produtos.Percomissao, 2)
@@ -114,7 +110,7 @@ Partial Public Class CatalogoProdutos
         If txtReserva.Text.Trim = "" Then txtReserva.Text = 0
         ' Units whose name contains MT or KG are fractional and show 3 decimals. All other units
         ' show whole quantities.
-        If Produtos.estoque_unidade.ToString.Contains("MT") Or Produtos.estoque_unidade.ToString.Contains("KG") Then
+        If Produtos.estoque_unidade.Contains("MT") Or Produtos.estoque_unidade.Contains("KG") Then
             txtSaldoAtual.Text = FormatNumber(Produtos.Estoque_Anterior + Produtos.entradas - Produtos.Saídas, 3)
             txtEntradas.Text = FormatNumber(Produtos.entradas, 3)
             txtSaldoAnterior.Text = FormatNumber(Produtos.Estoque_Anterior, 3)
@@ -237,7 +233,7 @@ Partial Public Class CatalogoProdutos
         txtComprar.Text = Produtos.comprar
         TxtAltura.Text = FormatNumber(Produtos.Altura, 2)
         TxtLargura.Text = FormatNumber(Produtos.Largura, 2)
-        TxtComprimento.Text = FormatNumber(Trim(Produtos.Comprimento), 2)
+        TxtComprimento.Text = FormatNumber(Produtos.Comprimento, 2)
 
 
         VerificarCombos(txtLinha, "linha_descricao", Produtos.estoque_linha, "Linha", "select * from linha where linha_codigo=" & Produtos.estoque_linha & ";")

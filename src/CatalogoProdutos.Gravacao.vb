@@ -182,15 +182,15 @@ Partial Public Class CatalogoProdutos
         Dim daEmpresas As New OleDb.OleDbDataAdapter("select * from empresa", New OleDb.OleDbConnection(BLL.Empresa.ConexaoEmpresas()))
         daEmpresas.Fill(Lista)
         Registros = 0
-        For Each e As DataRow In Lista.Rows
-            Conexao = New OleDb.OleDbConnection(BLL.Empresa.ConexaoDoBanco(BLL.Registro.Preencher(Of Model.Empresa)(e)))
+        For Each LinhaEmpresa As DataRow In Lista.Rows
+            Conexao = New OleDb.OleDbConnection(BLL.Empresa.ConexaoDoBanco(BLL.Registro.Preencher(Of Model.Empresa)(LinhaEmpresa)))
             cmd = New OleDb.OleDbCommand(ComandoSql, Conexao)
             For Each v In Valores : cmd.Parameters.AddWithValue("@valor", v) : Next
             Try
                 cmd.Connection.Open()
                 Registros += cmd.ExecuteNonQuery()
             Catch ex As Exception
-                MsgBox("Erro Durante Atualização da Empresa " & e("Código").ToString & ": " & Err.Description, MsgBoxStyle.Critical)
+                MsgBox("Erro Durante Atualização da Empresa " & LinhaEmpresa("Código").ToString & ": " & Err.Description, MsgBoxStyle.Critical)
             Finally
                 If Conexao.State = ConnectionState.Open Then Conexao.Close()
             End Try

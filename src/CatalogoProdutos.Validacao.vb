@@ -46,7 +46,7 @@ Partial Public Class CatalogoProdutos
     If txtCodigo.Text.Length > 5 Then
       MsgBox("Tamanho máximo do código do produto são 5 dígitos e apenas números.", vbInformation + vbOKOnly)
       txtCodigo.Focus()
-      ws_erro = "1"
+      ws_erro = 1
       Exit Sub
     Else
       If Fu_le_Meuini("produtos", "PermitirReferencia", 3).Trim.ToUpper = "S" Then
@@ -62,7 +62,7 @@ Partial Public Class CatalogoProdutos
             If Produtos.estoque_codigo <> txtCodigo.Text.Trim Then
               MsgBox("Referência inválida, já existe código de produto com esta referência: " & Produtos.estoque_codigo & " " & Produtos.estoque_descrição, vbInformation + vbOKOnly)
               txtReferencia.Focus()
-              ws_erro = "1"
+              ws_erro = 1
               Exit Sub
             End If
           End If
@@ -193,7 +193,7 @@ Partial Public Class CatalogoProdutos
         If txtNCM.Text.Trim.Length < 8 Then
           MsgBox("Verificar NCM, tamanho de 8 números.", vbCritical + vbOKOnly)
           txtNCM.Focus()
-          ws_erro = "1"
+          ws_erro = 1
           Exit Sub
         End If
       End If
@@ -206,7 +206,7 @@ Partial Public Class CatalogoProdutos
         If txtCest.Text.Trim.Length < 7 Then
           MsgBox("Verificar CEST, tamanho de 7 números, operação cancelada.", vbCritical + vbOKOnly)
           txtCest.Focus()
-          ws_erro = "1"
+          ws_erro = 1
           Exit Sub
         End If
       End If
@@ -216,8 +216,8 @@ Partial Public Class CatalogoProdutos
       If txtUnidade.Text.Trim = "" Then
         txtUnidade.Text = "UN"
       End If
-      ' ======================== Validação para tribitação
-      If EMpresas.Regime = "3" Then
+      ' ======================== Validação para tributação
+      If Empresas.Regime = "3" Then
         ' Regime "3" checks the first two CST characters against this list. Every other regime
         ' checks three characters against the CSOSN list. A mismatch only warns.
         Dim CSTs As String = "00,10,20,30,40,41,50,51,60,70,90" ' CST - Lucro Presumido
@@ -225,7 +225,7 @@ Partial Public Class CatalogoProdutos
           MsgBox("Código de CST Inválido, Verificar: " & Mid(txtSit2.Text, 1, 3) & vbCrLf & " Códigos Válidos: " & CSTs, vbOKOnly)
         End If
       Else
-        Dim CSOSNs As String = "101,102,103,201,202,203,300,400,500,900" ' CSONS - Simples Nacional
+        Dim CSOSNs As String = "101,102,103,201,202,203,300,400,500,900" ' CSOSN - Simples Nacional
         If CSOSNs.IndexOf(Mid(txtSit2.Text, 1, 3)) = -1 Then
           MsgBox("Código de CST Inválido, Verificar: " & Mid(txtSit2.Text, 1, 3) & vbCrLf & " Códigos Válidos: " & CSOSNs, vbOKOnly)
         End If
@@ -245,8 +245,8 @@ Partial Public Class CatalogoProdutos
         TxtComprimento.Text = 0
       End If
       If txtCustoMedio.Text.Trim = "" Then
-        ' Price, rate and percentage fields default to "0,00". Quantities and dimensions default
-        ' to 0.
+        ' Price, rate and percentage fields and the minimum sale quantity default to "0,00".
+        ' Other quantities and dimensions default to 0.
         txtCustoMedio.Text = "0,00"
       End If
       If txtAVista.Text.Trim = "" Then

@@ -49,13 +49,13 @@ Partial Public Class CatalogoProdutos
     Public ws_preçoKit, ws_opção2 As String
     Public Atualizadas As String
     Public Função As String
-    Public OEmpresas As BLL.Empresa
+    Public oEmpresas As BLL.Empresa
 
     ''' <summary>
-    ''' EMpresas and empresa are separate Model.Empresa fields. A value set through one is not
+    ''' Empresas and empresa are separate Model.Empresa fields. A value set through one is not
     ''' visible through the other.
     ''' </summary>
-    Public EMpresas As Model.Empresa
+    Public Empresas As Model.Empresa
     Friend WithEvents Label98 As System.Windows.Forms.Label
     ''' <summary>
     ''' Rates here are held as text. Arithmetic on them must parse Text first, and parsing without
@@ -211,8 +211,8 @@ Partial Public Class CatalogoProdutos
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     ''' <summary>
-    ''' BotãoServiços, Serviços and BtServiços are three distinct buttons. A press on one is never a
-    ''' press on the others.
+    ''' Of BotãoServiços, Serviços and BtServiços only Serviços is created and put on the toolbar;
+    ''' the other two stay Nothing.
     ''' </summary>
     Friend WithEvents BotãoServiços As System.Windows.Forms.ToolBarButton
     Friend WithEvents Serviços As System.Windows.Forms.ToolBarButton
@@ -257,7 +257,7 @@ Partial Public Class CatalogoProdutos
     Friend WithEvents Label72 As System.Windows.Forms.Label
     Private components As System.ComponentModel.IContainer
     ''' <summary>
-    ''' Oempresa, OEmpresas and oListaDeEmpresas are three separate BLL.Empresa references. Each is
+    ''' Oempresa, oEmpresas and oListaDeEmpresas are three separate BLL.Empresa references. Each is
     ''' Nothing until assigned, and setting one leaves the others unchanged.
     ''' </summary>
     Public Oempresa As BLL.Empresa
