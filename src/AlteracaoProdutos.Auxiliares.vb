@@ -19,14 +19,14 @@ Partial Public Class AlteracaoProdutos
 
     ''' <summary>Exclui os produtos filtrados sem venda desde DataUltimaVenda, e seus movimentos.</summary>
     Sub ExcluirProdutosSemVenda()
-        Dim Produtos As String = " from produtos " & ws_filtrados & " and estoque_ultvenda < ?"
+        Dim ProdutosSemVenda As String = " from produtos " & ws_filtrados & " and estoque_ultvenda < ?"
         Conexao = New OleDb.OleDbConnection(ConnectionString)
         Try
             Conexao.Open()
-            cmd = New OleDb.OleDbCommand("delete from movimento where codpro in (select estoque_codigo" & Produtos & ")", Conexao)
+            cmd = New OleDb.OleDbCommand("delete from movimento where codpro in (select estoque_codigo" & ProdutosSemVenda & ")", Conexao)
             cmd.Parameters.AddWithValue("@data", DataUltimaVenda.Value)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("delete" & Produtos, Conexao)
+            cmd = New OleDb.OleDbCommand("delete" & ProdutosSemVenda, Conexao)
             cmd.Parameters.AddWithValue("@data", DataUltimaVenda.Value)
             Registros = cmd.ExecuteNonQuery()
         Catch ex As Exception
@@ -37,7 +37,7 @@ Partial Public Class AlteracaoProdutos
     End Sub
 
     ''' <summary>Cada caixa de marcar habilita o campo que ela governa.</summary>
-    Private Sub CheckLinha_CheckedChanged(sender As Object, e As EventArgs) Handles CheckLinha.CheckedChanged, CheckSetor.CheckedChanged, CheckMarca.CheckedChanged, CheckLocal.CheckedChanged,
+    Private Sub CheckCampos_CheckedChanged(sender As Object, e As EventArgs) Handles CheckLinha.CheckedChanged, CheckSetor.CheckedChanged, CheckMarca.CheckedChanged, CheckLocal.CheckedChanged,
             ChkIBSAliquota.CheckedChanged, chkCBSAliquota.CheckedChanged, chkIBSCBS_CST.CheckedChanged, chkIBSCBS_cClassTrib.CheckedChanged
         ComboLinha.Enabled = CheckLinha.Checked
         ComboSetor.Enabled = CheckSetor.Checked

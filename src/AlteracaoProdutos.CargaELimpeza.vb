@@ -56,7 +56,6 @@ Partial Public Class AlteracaoProdutos
         ChkPacote.Checked = False
         chkInativo.Checked = False
         ChkEcfAliquota.Checked = False
-        ChkPrecoAtacado.Checked = False
         CheckZerarEstoque.Checked = False
         CheckMargemAvista.Checked = False
         CheckMargemTabela.Checked = False
@@ -86,13 +85,13 @@ Partial Public Class AlteracaoProdutos
         EncheCombo(txtMoeda, "select * from moedas", "descrição", "código")
         EncheCombo(txtClassFiscal, "select * from clafiscal", "descricao", "codigo")
 
-        ' The same tables are loaded again into separate DataTables. That keeps the filter combos'
-        ' selections independent of the edit combos above.
+        ' The same tables are loaded again into separate DataTables. That keeps the update combos'
+        ' selections independent of the filter combos above.
         EncheCombo(ComboLinha, "select * from linha", "Linha_descricao", "linha_codigo")
         EncheCombo(ComboSetor, "select * from setor", "setor_descricao", "setor_codigo")
         EncheCombo(ComboMarca, "select * from marca", "marca", "código")
         EncheCombo(ComboLocal, "select * from localização", "descrição", "código")
-        ' The filter combos start disabled and blank, so no filter applies until they are enabled.
+        ' The update combos start disabled and blank; each is enabled by its check box.
         ComboLinha.Enabled = False
         ComboSetor.Enabled = False
         ComboMarca.Enabled = False
@@ -109,11 +108,11 @@ Partial Public Class AlteracaoProdutos
     End Sub
 
     ''' <summary>
-    ''' Binds a combo to the rows of a query, showing NomeCampo and returning Indice as the value.
+    ''' Binds a combo to the rows of a query, showing NomeCampo and returning CampoCódigo as the value.
     ''' Errors are reported in a message box rather than thrown, and the combo always ends with no
     ''' selection.
     ''' </summary>
-    Private Sub EncheCombo(NomeCombo As ComboBox, Sql As String, NomeCampo As String, Indice As String)
+    Private Sub EncheCombo(Combo As ComboBox, Sql As String, NomeCampo As String, CampoCódigo As String)
         ' Each call replaces the shared Conexao with a new connection. Fill opens it and closes it
         ' again because it starts closed.
         Conexao = New OleDbConnection(ConnectionString)
@@ -126,17 +125,17 @@ Partial Public Class AlteracaoProdutos
             Da.Fill(Dt)
             ' Clearing the old source first lets the combo be refilled without the previous
             ' table's binding carrying over.
-            NomeCombo.DataSource = Nothing
-            NomeCombo.DataSource = Dt
-            NomeCombo.DisplayMember = NomeCampo
-            NomeCombo.ValueMember = Indice
+            Combo.DataSource = Nothing
+            Combo.DataSource = Dt
+            Combo.DisplayMember = NomeCampo
+            Combo.ValueMember = CampoCódigo
 
         Catch ex As Exception
             MsgBox("Erro na Busca de FormaPagto(Combo). " & Err.Description, MsgBoxStyle.Critical, "ERRO")
         End Try
         ' This runs after the Catch as well, so a failed load still leaves the combo unselected
         ' instead of showing the first row as if it had been chosen.
-        NomeCombo.SelectedIndex = -1
+        Combo.SelectedIndex = -1
     End Sub
 
 End Class

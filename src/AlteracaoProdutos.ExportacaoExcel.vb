@@ -17,7 +17,6 @@ Partial Public Class AlteracaoProdutos
         Dim objWk
         Dim objSheet As Excel.Worksheet
         Dim Ln As Integer
-        Dim Qtd As Integer
         Dim FileName As String
 
         Try
@@ -52,7 +51,6 @@ Partial Public Class AlteracaoProdutos
         Cursor = Cursors.WaitCursor
         ' Row 1 holds the headers, so data starts at row 2 and the record count is Ln - 1.
         Ln = 1
-        Qtd = 1
         Conexao = New OleDb.OleDbConnection(ConnectionString)
         ' The query appends ws_filtrados, so the workbook holds the same rows the filter selected
         ' in the grid.
@@ -102,7 +100,6 @@ Partial Public Class AlteracaoProdutos
                 End With
                 While MyDR.Read
                     Ln = Ln + 1
-                    Qtd = Qtd + 1
 
                     With objSheet
                         ' The leading apostrophe makes Excel store the value as text, so codes,

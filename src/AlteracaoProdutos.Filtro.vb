@@ -51,18 +51,18 @@ Partial Public Class AlteracaoProdutos
         End If
 
         If txtLinha.Text <> "" Then
-            ' The append reads WS_CodigoCombo right after this call, so the lookup has to run
+            ' The append reads ws_codigocombo right after this call, so the lookup has to run
             ' first.
             VerificarCombos("linha", txtLinha.Text, "linha_descricao", "linha_codigo")
-            ws_filtro = ws_filtro & " and estoque_linha=" & WS_CodigoCombo
+            ws_filtro = ws_filtro & " and estoque_linha=" & ws_codigocombo
         End If
         If txtSetor.Text <> "" Then
             VerificarCombos("setor", txtSetor.Text, "setor_descricao", "setor_codigo")
-            ws_filtro = ws_filtro & " and estoque_setor=" & WS_CodigoCombo
+            ws_filtro = ws_filtro & " and estoque_setor=" & ws_codigocombo
         End If
         If txtMarca.Text <> "" Then
             VerificarCombos("marca", txtMarca.Text, "marca", "código")
-            ws_filtro = ws_filtro & " and estoque_marca=" & WS_CodigoCombo
+            ws_filtro = ws_filtro & " and estoque_marca=" & ws_codigocombo
         End If
 
         ' SelectedIndex -1 means no field is chosen. In that case TxtCampo and ComboSinal are
@@ -230,7 +230,6 @@ Partial Public Class AlteracaoProdutos
         DataGridView1.Columns("Ativo").Width = 50
         DataGridView1.Columns("ICMS").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("Minimo").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView1.Columns("ICMS").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView1.Columns("Tributo").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
         DataGridView1.Columns("TributoST").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
         DataGridView1.Columns("Avista").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
@@ -264,7 +263,7 @@ Partial Public Class AlteracaoProdutos
 
 
         ' This is set only after a search completes. An early exit on validation leaves the
-        ' previous filter in place. It always matches the rows now shown in the grid.
+        ' previous filter in place.
         ws_filtrados = ws_filtro
         DataGridView1.Focus()
     End Sub
@@ -285,9 +284,6 @@ Partial Public Class AlteracaoProdutos
         ComboCampos.SelectedIndex = -1
         TxtCampo.Text = ""
         DataGridView1.DataSource = Nothing
-        txtLinha.SelectedIndex = -1
-        txtSetor.SelectedIndex = -1
-        txtMarca.SelectedIndex = -1
         txtPeso.Text = ""
         CheckPeso.Checked = False
         ComboSinal.Text = "="

@@ -7,10 +7,9 @@ Partial Public Class AlteracaoProdutos
     Inherits System.Windows.Forms.Form
 
     Private Sub btProcessar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btProcessar.Click
-        Dim i, LinhaSelecionada, p As Integer
+        Dim i, Gerados As Integer
         Dim Codigo As String
-        Dim Soma, K, R As Integer
-        Dim X As Integer
+        Dim Soma, MultiploDeDez, Digito As Integer
 
         ws_opção = ""
         Valores.Clear()
@@ -55,28 +54,28 @@ Partial Public Class AlteracaoProdutos
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cest=" + Parametro(Trim(txtCest.Text.Trim))
+            ws_opção = ws_opção & " cest=" + Parametro(txtCest.Text.Trim)
         End If
 
         If CheckCSTPIS.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cstpis=" + Parametro(Trim(txtCSTPIS.Text.Trim))
+            ws_opção = ws_opção & " cstpis=" + Parametro(txtCSTPIS.Text.Trim)
         End If
 
         If CheckCSTCOFINS.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " cstcofins=" + Parametro(Trim(txtCSTCOFINS.Text.Trim))
+            ws_opção = ws_opção & " cstcofins=" + Parametro(txtCSTCOFINS.Text.Trim)
         End If
 
         If CheckCSTIPI.Checked Then
             If Trim(ws_opção) <> "" Then
                 ws_opção = ws_opção & ","
             End If
-            ws_opção = ws_opção & " sittribipi=" + Parametro(Trim(txtCSTIPI.Text.Trim))
+            ws_opção = ws_opção & " sittribipi=" + Parametro(txtCSTIPI.Text.Trim)
         End If
 
         If CheckEstoqueMinimo.Checked Then
@@ -531,34 +530,33 @@ Partial Public Class AlteracaoProdutos
                 Soma = Mid(Codigo, 10, 1) * 3 + Soma
                 Soma = Mid(Codigo, 11, 1) * 1 + Soma
                 Soma = Mid(Codigo, 12, 1) * 3 + Soma
-                K = 300
+                MultiploDeDez = 300
                 Do
-                    R = K - Soma
-                    If R = 10 Then
-                        R = 0
+                    Digito = MultiploDeDez - Soma
+                    If Digito = 10 Then
+                        Digito = 0
                         Exit Do
-                    ElseIf R < 10 Then
+                    ElseIf Digito < 10 Then
                         Exit Do
                     Else
-                        K = K - 10
+                        MultiploDeDez = MultiploDeDez - 10
                     End If
-                Loop While K >= 10
+                Loop While MultiploDeDez >= 10
 
-                Codigo = Codigo + Trim(Str(R))
-                X = Mid(Codigo, 13, 1)
+                Codigo = Codigo + Trim(Str(Digito))
                 Try
                     MySql = " update produtos set estoque_codbarras=? where estoque_codigo=? and estoque_codbarras='' "
                     cmd = New OleDbCommand(MySql, Conexao)
                     cmd.Parameters.AddWithValue("@codbarras", Codigo)
                     cmd.Parameters.AddWithValue("@codigo", DataGridView1.Rows(i).Cells(0).Value.ToString)
                     Registros = cmd.ExecuteNonQuery
-                    p += Registros
-                Catch qq As Exception
+                    Gerados += Registros
+                Catch ex As Exception
                     MsgBox("Erro durante atualização do código de barras do produto: " & DataGridView1.Rows(i).Cells(0).Value.ToString & " " & Err.Description)
                 End Try
             Next
             Conexao.Close()
-            MsgBox("Foram gerados " & p & " código de barras.", vbInformation)
+            MsgBox("Foram gerados " & Gerados & " código de barras.", vbInformation)
             Exit Sub
         End If
 
@@ -571,7 +569,7 @@ Partial Public Class AlteracaoProdutos
                     Continue For
                 End If
                 If Len(DataGridView1.Rows(i).Cells("estoque_codBarras").Value.ToString) > 12 Then
-                    If Not CBool(Ean13(Trim(DataGridView1.Rows(i).Cells("estoque_codBarras").Value.ToString))) Then
+                    If Not Ean13(Trim(DataGridView1.Rows(i).Cells("estoque_codBarras").Value.ToString)) Then
                         Msg = Msg & " Código de Barras do produto: " + DataGridView1.Rows(i).Cells("código").Value.ToString + ", Não Confere: " + DataGridView1.Rows(i).Cells("estoque_codBarras").Value.ToString & vbCrLf
                     End If
                 Else
@@ -581,16 +579,15 @@ Partial Public Class AlteracaoProdutos
             If System.IO.Directory.Exists(App_Path() + "\arquivos") = False Then
                 System.IO.Directory.CreateDirectory(App_Path() + "\arquivos")
             End If
-            Dim texto As String
-            texto = App_Path() + "\arquivos\" & "CodBarras-Inconsistências-" & Replace(Today, "/", "-") & ".txt"
+            Dim Arquivo As String
+            Arquivo = App_Path() + "\arquivos\" & "CodBarras-Inconsistências-" & Replace(Today, "/", "-") & ".txt"
             Dim objWriter As System.IO.StreamWriter
-            objWriter = Nothing
-            objWriter = New System.IO.StreamWriter(texto)
+            objWriter = New System.IO.StreamWriter(Arquivo)
             objWriter.Write(Msg)
             objWriter.Flush()
             objWriter.Close()
             Cursor = Cursors.Default
-            Process.Start(texto)
+            Process.Start(Arquivo)
             Exit Sub
         End If
 

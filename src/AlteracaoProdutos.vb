@@ -83,8 +83,7 @@ Partial Public Class AlteracaoProdutos
     Friend WithEvents CheckSitTrib As System.Windows.Forms.CheckBox
     Friend WithEvents CheckClassFiscalNfe As System.Windows.Forms.CheckBox
     ''' <summary>
-    ''' A ComboBox despite the txt prefix. txtClassFiscal and txtMoeda below are ComboBox controls
-    ''' too.
+    ''' A ComboBox despite the txt prefix. txtClassFiscal and txtMoeda are ComboBox controls too.
     ''' </summary>
     Friend WithEvents txtUnidade As System.Windows.Forms.ComboBox
     Friend WithEvents CheckEstoqueMinimo As System.Windows.Forms.CheckBox
