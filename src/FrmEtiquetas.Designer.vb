@@ -76,7 +76,7 @@ Partial Class FrmEtiquetas
         Me.Button1.Text = "Sair"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'PreviewEtiqueta
+        'FrmEtiquetas
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -86,7 +86,7 @@ Partial Class FrmEtiquetas
         Me.Controls.Add(Me.btnImprimir)
         Me.Controls.Add(Me.btnPreview)
         Me.Controls.Add(Me.PrintPreviewControl1)
-        Me.Name = "PreviewEtiqueta"
+        Me.Name = "FrmEtiquetas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
 

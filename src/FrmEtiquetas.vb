@@ -8,7 +8,7 @@ Public Class FrmEtiquetas
     Private preco As String = CatalogoProdutos.txtTabela.Text
     Private CodBarras As String = CatalogoProdutos.txtCodBarras.Text
 
-    Private Sub PreviewEtiqueta_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEtiquetas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Define o tamanho do papel da etiqueta (em centésimos de polegada)
         Dim tamanho = New System.Drawing.Printing.PaperSize("Etiqueta", 1100, 400)
         ' 1100 x 400 is an 11 x 4 inch label.
@@ -23,7 +23,7 @@ Public Class FrmEtiquetas
     End Sub
 
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
-        PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController ' Mono's preview leaves its own
+        PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController ' Mono's preview leaves its own PreviewPrintController on the document
         PrintDocument1.Print()
     End Sub
 

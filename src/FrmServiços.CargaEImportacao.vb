@@ -24,22 +24,22 @@ Partial Public Class FrmServiços
         Try
             Conexao.Open()
             For Each Linha As String In IO.File.ReadAllLines(Abrir.FileName)
-                Dim c() As String = Linha.Split(";"c)
-                If c.Length < 5 OrElse Trim(c(0)) = "" OrElse Trim(c(1)) = "" Then Continue For
+                Dim Campos() As String = Linha.Split(";"c)
+                If Campos.Length < 5 OrElse Trim(Campos(0)) = "" OrElse Trim(Campos(1)) = "" Then Continue For
                 cmd = New OleDb.OleDbCommand("select count(*) from servicos where codpro=? and servico=?", Conexao)
-                cmd.Parameters.AddWithValue("@codpro", Trim(c(0)))
-                cmd.Parameters.AddWithValue("@servico", Trim(c(1)))
+                cmd.Parameters.AddWithValue("@codpro", Trim(Campos(0)))
+                cmd.Parameters.AddWithValue("@servico", Trim(Campos(1)))
                 MyDR = cmd.ExecuteReader()
                 MyDR.Read()
                 Dim Existe As Boolean = CInt(MyDR(0)) > 0
                 MyDR.Close()
                 If Existe Then Continue For
                 cmd = New OleDb.OleDbCommand("INSERT INTO servicos(codpro,Servico,Valor1,Valor2,Valor3,obs,ultimaAlteração) VALUES(?,?,?,?,?,' ',?)", Conexao)
-                cmd.Parameters.AddWithValue("@codpro", Trim(c(0)))
-                cmd.Parameters.AddWithValue("@servico", Trim(c(1)))
-                cmd.Parameters.AddWithValue("@valor1", Trim(c(2)))
-                cmd.Parameters.AddWithValue("@valor2", Trim(c(3)))
-                cmd.Parameters.AddWithValue("@valor3", Trim(c(4)))
+                cmd.Parameters.AddWithValue("@codpro", Trim(Campos(0)))
+                cmd.Parameters.AddWithValue("@servico", Trim(Campos(1)))
+                cmd.Parameters.AddWithValue("@valor1", Trim(Campos(2)))
+                cmd.Parameters.AddWithValue("@valor2", Trim(Campos(3)))
+                cmd.Parameters.AddWithValue("@valor3", Trim(Campos(4)))
                 cmd.Parameters.AddWithValue("@data", Today)
                 cmd.ExecuteNonQuery()
                 Importados += 1

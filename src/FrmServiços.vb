@@ -14,8 +14,6 @@ Public Class FrmServiços
 
     Public Sub New()
         InitializeComponent()
-        ' Load and Button7.Click are attached here, not with Handles, so they are not listed in
-        ' the designer file.
         AddHandler Load, AddressOf Serviços_Load
         AddHandler Button7.Click, AddressOf Button7_Click
     End Sub
@@ -215,9 +213,9 @@ Public Class FrmServiços
         TxtPreço1.Text = Me.DataGridView1.CurrentRow.Cells(3).Value.ToString()
         TxtPreço2.Text = Me.DataGridView1.CurrentRow.Cells(4).Value.ToString()
         TxtPreço3.Text = Me.DataGridView1.CurrentRow.Cells(5).Value.ToString()
-        TxtProduto.Text = Trim(Me.DataGridView1.CurrentRow.Cells(1).Value.ToString.Trim())
-        TxtServiço.Text = Trim(Me.DataGridView1.CurrentRow.Cells(2).Value.ToString.Trim())
-        TxtFiltroServiço.Text = Trim(Me.DataGridView1.CurrentRow.Cells(2).Value.ToString.Trim())
+        TxtProduto.Text = Me.DataGridView1.CurrentRow.Cells(1).Value.ToString.Trim()
+        TxtServiço.Text = Me.DataGridView1.CurrentRow.Cells(2).Value.ToString.Trim()
+        TxtFiltroServiço.Text = Me.DataGridView1.CurrentRow.Cells(2).Value.ToString.Trim()
         linha = DataGridView1.CurrentRow.Index
         TxtPreço1.Focus()
     End Sub
@@ -335,10 +333,9 @@ Public Class FrmServiços
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is wired to CheckAlterarTodos. It selects or clears every
-    ''' grid row, the same as CheckBox1 does.
+    ''' Selects or clears every grid row, the same as CheckBox1 does.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAlterarTodos.CheckedChanged
+    Private Sub CheckAlterarTodos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAlterarTodos.CheckedChanged
         If CheckAlterarTodos.Checked = True Then
             DataGridView1.SelectAll()
         Else
@@ -387,7 +384,7 @@ Public Class FrmServiços
 
     End Sub
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Me.Close()
     End Sub
 
@@ -563,7 +560,7 @@ Public Class FrmServiços
         Dim NR_Linha As Integer = 0
 
         ' y is the vertical position on the page in millimetres.
-        Dim y As Integer = 41
+        Dim y As Integer
 
         'Logotipo
         If Dir(App_Path() + "\Imagens\Logo.jpg") <> "" Then
@@ -671,7 +668,7 @@ Public Class FrmServiços
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles txtPerc1.TextChanged
+    Private Sub txtPerc1_TextChanged(sender As Object, e As EventArgs) Handles txtPerc1.TextChanged
 
     End Sub
 
@@ -688,8 +685,7 @@ Public Class FrmServiços
             Exit Sub
         End If
 
-        ' The loop variable hides the field linha here. After the loop, the field still holds
-        ' nothing from this loop.
+        ' The loop variable hides the field linha here, so the loop leaves the field unchanged.
         For Each linha As DataGridViewRow In Me.DataGridView1.Rows
 
             If linha.Selected = True Then
@@ -712,8 +708,7 @@ Public Class FrmServiços
                     End If
                     ' UltimaAlteração is always the last SET item, so each "valor=...," clause
                     ' above always has something after its comma. If all three boxes are blank,
-                    ' only the date changes. The date is written as a literal in the current
-                    ' culture's short format.
+                    ' only the date changes. The date is written as a literal, yyyy-MM-dd HH:mm:ss.
                     MySql = MySql & " UltimaAlteração='" & ConverteDataSQL(Today) & "' where  codpro=? and servico =?"
                     cmd = New OleDbCommand(MySql, Conexao)
                     Try
@@ -796,7 +791,7 @@ Public Class FrmServiços
         txtPerc3.Text = ""
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_1(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             DataGridView1.SelectAll()
         Else

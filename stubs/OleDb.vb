@@ -89,9 +89,9 @@ Namespace Global.System.Data.OleDb
             Dim abriu = Connection.State <> ConnectionState.Open
             If abriu Then Connection.Open()
             Try
-                Using c As New SqliteCommand(SqlLite.Traduzir(CommandText), Connection.Lite)
+                Using c As New SqliteCommand(SQLite.Traduzir(CommandText), Connection.Lite)
                     For Each v In Parameters
-                        c.Parameters.Add(New SqliteParameter With {.Value = SqlLite.Valor(v)})
+                        c.Parameters.Add(New SqliteParameter With {.Value = SQLite.Valor(v)})
                     Next
                     Return acao(c)
                 End Using
@@ -159,7 +159,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     ' What Jet and SQL Server take and SQLite lacks, rewritten before the statement runs.
-    Friend Module SqlLite
+    Friend Module SQLite
         Function Traduzir(sql As String) As String
             sql = Regex.Replace(sql, "'(?:[^']|'')*'|\[[^\]]*\]|[^'\[]+", Function(m) If(m.Value.StartsWith("'"), Literal(m.Value), If(m.Value.StartsWith("["), m.Value, Codigo(m.Value))))
             Dim top = Regex.Match(sql, "^(\s*select\s+(?:distinct\s+)?)top\s+(\d+)\s+(.*?)[\s;]*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)

@@ -1,4 +1,3 @@
-Imports Mono.Data.Sqlite
 Imports Produtos
 
 Public Class JanelasTransferenciaTests
