@@ -284,6 +284,10 @@ Partial Public Class AlteracaoProdutos
         ComboCampos.SelectedIndex = -1
         TxtCampo.Text = ""
         DataGridView1.DataSource = Nothing
+        ' Set a second time: a list bound to its table falls back to its first item after the first -1.
+        txtLinha.SelectedIndex = -1
+        txtSetor.SelectedIndex = -1
+        txtMarca.SelectedIndex = -1
         txtPeso.Text = ""
         CheckPeso.Checked = False
         ComboSinal.Text = "="

@@ -47,6 +47,7 @@ Public Class AlteracaoTests
                 f.Button1.PerformClick()
                 Assert.Equal("1 Registros Filtrados.", f.Label1.Text)
                 f.Button2.PerformClick()
+                Assert.Equal("", f.txtLinha.Text)
                 f.CheckPorReferencia.Checked = True
                 f.txtReferencia1.Text = "R4"
                 f.Button1.PerformClick()
